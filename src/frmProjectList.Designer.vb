@@ -1,0 +1,235 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmProjectList
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnInputJobName = New System.Windows.Forms.Button
+        Me.lblTotalRecord = New System.Windows.Forms.Label
+        Me.lblStatus = New System.Windows.Forms.Label
+        Me.btnClose = New System.Windows.Forms.Button
+        Me.btnSelect = New System.Windows.Forms.Button
+        Me.dgItem = New System.Windows.Forms.DataGrid
+        Me.DataGridTableStyle1 = New System.Windows.Forms.DataGridTableStyle
+        Me.colInternalID = New System.Windows.Forms.DataGridTextBoxColumn
+        Me.colJobNumber = New System.Windows.Forms.DataGridTextBoxColumn
+        Me.colJobName = New System.Windows.Forms.DataGridTextBoxColumn
+        Me.colDepartmentID = New System.Windows.Forms.DataGridTextBoxColumn
+        Me.colDepartmentName = New System.Windows.Forms.DataGridTextBoxColumn
+        Me.txtJobName = New System.Windows.Forms.TextBox
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.txtJobNo = New System.Windows.Forms.TextBox
+        Me.btnInputJobNo = New System.Windows.Forms.Button
+        Me.btnSearch = New System.Windows.Forms.Button
+        Me.SuspendLayout()
+        '
+        'btnInputJobName
+        '
+        Me.btnInputJobName.Location = New System.Drawing.Point(218, 36)
+        Me.btnInputJobName.Name = "btnInputJobName"
+        Me.btnInputJobName.Size = New System.Drawing.Size(18, 20)
+        Me.btnInputJobName.TabIndex = 4
+        Me.btnInputJobName.Text = "i"
+        '
+        'lblTotalRecord
+        '
+        Me.lblTotalRecord.ForeColor = System.Drawing.Color.Red
+        Me.lblTotalRecord.Location = New System.Drawing.Point(3, 65)
+        Me.lblTotalRecord.Name = "lblTotalRecord"
+        Me.lblTotalRecord.Size = New System.Drawing.Size(31, 17)
+        Me.lblTotalRecord.Text = "0"
+        '
+        'lblStatus
+        '
+        Me.lblStatus.ForeColor = System.Drawing.Color.Red
+        Me.lblStatus.Location = New System.Drawing.Point(148, 64)
+        Me.lblStatus.Name = "lblStatus"
+        Me.lblStatus.Size = New System.Drawing.Size(88, 18)
+        Me.lblStatus.Text = "Please wait..."
+        Me.lblStatus.Visible = False
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(5, 297)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(113, 20)
+        Me.btnClose.TabIndex = 6
+        Me.btnClose.Text = "Close"
+        '
+        'btnSelect
+        '
+        Me.btnSelect.Location = New System.Drawing.Point(124, 297)
+        Me.btnSelect.Name = "btnSelect"
+        Me.btnSelect.Size = New System.Drawing.Size(113, 20)
+        Me.btnSelect.TabIndex = 7
+        Me.btnSelect.Text = "Select"
+        '
+        'dgItem
+        '
+        Me.dgItem.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.dgItem.Location = New System.Drawing.Point(4, 88)
+        Me.dgItem.Name = "dgItem"
+        Me.dgItem.Size = New System.Drawing.Size(232, 203)
+        Me.dgItem.TabIndex = 30
+        Me.dgItem.TableStyles.Add(Me.DataGridTableStyle1)
+        '
+        'DataGridTableStyle1
+        '
+        Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colInternalID)
+        Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colJobNumber)
+        Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colJobName)
+        Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colDepartmentID)
+        Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colDepartmentName)
+        Me.DataGridTableStyle1.MappingName = "tbJob"
+        '
+        'colInternalID
+        '
+        Me.colInternalID.Format = ""
+        Me.colInternalID.FormatInfo = Nothing
+        Me.colInternalID.HeaderText = "ItemID"
+        Me.colInternalID.MappingName = "InternalID"
+        Me.colInternalID.Width = 0
+        '
+        'colJobNumber
+        '
+        Me.colJobNumber.Format = ""
+        Me.colJobNumber.FormatInfo = Nothing
+        Me.colJobNumber.HeaderText = "Job No"
+        Me.colJobNumber.MappingName = "JobNumber"
+        Me.colJobNumber.NullText = ""
+        Me.colJobNumber.Width = 100
+        '
+        'colJobName
+        '
+        Me.colJobName.Format = ""
+        Me.colJobName.FormatInfo = Nothing
+        Me.colJobName.HeaderText = "Name"
+        Me.colJobName.MappingName = "JobName"
+        Me.colJobName.NullText = ""
+        Me.colJobName.Width = 150
+        '
+        'colDepartmentID
+        '
+        Me.colDepartmentID.Format = ""
+        Me.colDepartmentID.FormatInfo = Nothing
+        Me.colDepartmentID.MappingName = "DepartmentID"
+        Me.colDepartmentID.NullText = "-1"
+        Me.colDepartmentID.Width = 0
+        '
+        'colDepartmentName
+        '
+        Me.colDepartmentName.Format = ""
+        Me.colDepartmentName.FormatInfo = Nothing
+        Me.colDepartmentName.HeaderText = "Dept. Name"
+        Me.colDepartmentName.MappingName = "DepartmentName"
+        Me.colDepartmentName.NullText = """"""
+        Me.colDepartmentName.Width = 100
+        '
+        'txtJobName
+        '
+        Me.txtJobName.Location = New System.Drawing.Point(67, 35)
+        Me.txtJobName.Name = "txtJobName"
+        Me.txtJobName.Size = New System.Drawing.Size(145, 21)
+        Me.txtJobName.TabIndex = 3
+        '
+        'Label1
+        '
+        Me.Label1.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.Label1.Location = New System.Drawing.Point(4, 36)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(57, 20)
+        Me.Label1.Text = "Name:"
+        '
+        'Label3
+        '
+        Me.Label3.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.Label3.Location = New System.Drawing.Point(4, 9)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(57, 20)
+        Me.Label3.Text = "Job No:"
+        '
+        'txtJobNo
+        '
+        Me.txtJobNo.Location = New System.Drawing.Point(67, 8)
+        Me.txtJobNo.Name = "txtJobNo"
+        Me.txtJobNo.Size = New System.Drawing.Size(145, 21)
+        Me.txtJobNo.TabIndex = 1
+        '
+        'btnInputJobNo
+        '
+        Me.btnInputJobNo.Location = New System.Drawing.Point(218, 8)
+        Me.btnInputJobNo.Name = "btnInputJobNo"
+        Me.btnInputJobNo.Size = New System.Drawing.Size(18, 20)
+        Me.btnInputJobNo.TabIndex = 2
+        Me.btnInputJobNo.Text = "i"
+        '
+        'btnSearch
+        '
+        Me.btnSearch.Location = New System.Drawing.Point(67, 62)
+        Me.btnSearch.Name = "btnSearch"
+        Me.btnSearch.Size = New System.Drawing.Size(75, 20)
+        Me.btnSearch.TabIndex = 43
+        Me.btnSearch.Text = "Search"
+        '
+        'frmProjectList
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
+        Me.AutoScroll = True
+        Me.ClientSize = New System.Drawing.Size(240, 320)
+        Me.Controls.Add(Me.btnSearch)
+        Me.Controls.Add(Me.btnInputJobNo)
+        Me.Controls.Add(Me.btnInputJobName)
+        Me.Controls.Add(Me.lblTotalRecord)
+        Me.Controls.Add(Me.lblStatus)
+        Me.Controls.Add(Me.btnClose)
+        Me.Controls.Add(Me.btnSelect)
+        Me.Controls.Add(Me.dgItem)
+        Me.Controls.Add(Me.txtJobName)
+        Me.Controls.Add(Me.txtJobNo)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label1)
+        Me.Location = New System.Drawing.Point(0, 0)
+        Me.Name = "frmProjectList"
+        Me.Text = "frmItemList"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents btnInputJobName As System.Windows.Forms.Button
+    Friend WithEvents lblTotalRecord As System.Windows.Forms.Label
+    Friend WithEvents lblStatus As System.Windows.Forms.Label
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents btnSelect As System.Windows.Forms.Button
+    Friend WithEvents dgItem As System.Windows.Forms.DataGrid
+    Friend WithEvents txtJobName As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtJobNo As System.Windows.Forms.TextBox
+    Friend WithEvents btnInputJobNo As System.Windows.Forms.Button
+    Friend WithEvents DataGridTableStyle1 As System.Windows.Forms.DataGridTableStyle
+    Friend WithEvents colJobNumber As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents colJobName As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents colInternalID As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents btnSearch As System.Windows.Forms.Button
+    Friend WithEvents colDepartmentID As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents colDepartmentName As System.Windows.Forms.DataGridTextBoxColumn
+End Class

@@ -1,0 +1,271 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmStockTransfer
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lblTitle = New System.Windows.Forms.Label
+        Me.btnClose = New System.Windows.Forms.Button
+        Me.btnAddItem = New System.Windows.Forms.Button
+        Me.dtpTranDate = New System.Windows.Forms.DateTimePicker
+        Me.lblDate = New System.Windows.Forms.Label
+        Me.gridView = New System.Windows.Forms.DataGrid
+        Me.DataGridTableStyle1 = New System.Windows.Forms.DataGridTableStyle
+        Me.colInternalID = New System.Windows.Forms.DataGridTextBoxColumn
+        Me.colEdit = New System.Windows.Forms.DataGridTextBoxColumn
+        Me.colRemove = New System.Windows.Forms.DataGridTextBoxColumn
+        Me.colItemNumber = New System.Windows.Forms.DataGridTextBoxColumn
+        Me.colDescription = New System.Windows.Forms.DataGridTextBoxColumn
+        Me.colAdjQtyBy = New System.Windows.Forms.DataGridTextBoxColumn
+        Me.btnSave = New System.Windows.Forms.Button
+        Me.lblTotalRecord = New System.Windows.Forms.Label
+        Me.lblStatus = New System.Windows.Forms.Label
+        Me.cboLocationFrom = New System.Windows.Forms.ComboBox
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.cboLocationTo = New System.Windows.Forms.ComboBox
+        Me.btnExpand = New System.Windows.Forms.Button
+        Me.SuspendLayout()
+        '
+        'lblTitle
+        '
+        Me.lblTitle.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.lblTitle.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.lblTitle.Location = New System.Drawing.Point(3, 6)
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Size = New System.Drawing.Size(115, 20)
+        Me.lblTitle.Text = ">>Stock Transfer"
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(5, 297)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(113, 20)
+        Me.btnClose.TabIndex = 51
+        Me.btnClose.Text = "Close"
+        '
+        'btnAddItem
+        '
+        Me.btnAddItem.Location = New System.Drawing.Point(98, 113)
+        Me.btnAddItem.Name = "btnAddItem"
+        Me.btnAddItem.Size = New System.Drawing.Size(102, 20)
+        Me.btnAddItem.TabIndex = 52
+        Me.btnAddItem.Text = "Add Item"
+        '
+        'dtpTranDate
+        '
+        Me.dtpTranDate.CustomFormat = "dd/MM/yyyy"
+        Me.dtpTranDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpTranDate.Location = New System.Drawing.Point(98, 85)
+        Me.dtpTranDate.Name = "dtpTranDate"
+        Me.dtpTranDate.Size = New System.Drawing.Size(138, 22)
+        Me.dtpTranDate.TabIndex = 59
+        '
+        'lblDate
+        '
+        Me.lblDate.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.lblDate.Location = New System.Drawing.Point(5, 87)
+        Me.lblDate.Name = "lblDate"
+        Me.lblDate.Size = New System.Drawing.Size(68, 20)
+        Me.lblDate.Text = "Date:"
+        '
+        'gridView
+        '
+        Me.gridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.gridView.Location = New System.Drawing.Point(5, 139)
+        Me.gridView.Name = "gridView"
+        Me.gridView.PreferredRowHeight = 60
+        Me.gridView.RowHeadersVisible = False
+        Me.gridView.Size = New System.Drawing.Size(232, 152)
+        Me.gridView.TabIndex = 61
+        Me.gridView.TableStyles.Add(Me.DataGridTableStyle1)
+        '
+        'DataGridTableStyle1
+        '
+        Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colInternalID)
+        Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colEdit)
+        Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colRemove)
+        Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colItemNumber)
+        Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colDescription)
+        Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colAdjQtyBy)
+        Me.DataGridTableStyle1.MappingName = "tbItemList"
+        '
+        'colInternalID
+        '
+        Me.colInternalID.Format = ""
+        Me.colInternalID.FormatInfo = Nothing
+        Me.colInternalID.HeaderText = "InternalID"
+        Me.colInternalID.MappingName = "InternalID"
+        Me.colInternalID.Width = 0
+        '
+        'colEdit
+        '
+        Me.colEdit.Format = ""
+        Me.colEdit.FormatInfo = Nothing
+        Me.colEdit.MappingName = "EditCol"
+        '
+        'colRemove
+        '
+        Me.colRemove.Format = ""
+        Me.colRemove.FormatInfo = Nothing
+        Me.colRemove.MappingName = "RemoveCol"
+        '
+        'colItemNumber
+        '
+        Me.colItemNumber.Format = ""
+        Me.colItemNumber.FormatInfo = Nothing
+        Me.colItemNumber.HeaderText = "Item Number"
+        Me.colItemNumber.MappingName = "ItemNumber"
+        Me.colItemNumber.NullText = ""
+        Me.colItemNumber.Width = 70
+        '
+        'colDescription
+        '
+        Me.colDescription.Format = ""
+        Me.colDescription.FormatInfo = Nothing
+        Me.colDescription.HeaderText = "Description"
+        Me.colDescription.MappingName = "Description"
+        Me.colDescription.NullText = ""
+        Me.colDescription.Width = 150
+        '
+        'colAdjQtyBy
+        '
+        Me.colAdjQtyBy.Format = ""
+        Me.colAdjQtyBy.FormatInfo = Nothing
+        Me.colAdjQtyBy.HeaderText = "Qty. To Transfer"
+        Me.colAdjQtyBy.MappingName = "AdjustQtyBy"
+        Me.colAdjQtyBy.NullText = "0"
+        Me.colAdjQtyBy.Width = 120
+        '
+        'btnSave
+        '
+        Me.btnSave.Enabled = False
+        Me.btnSave.Location = New System.Drawing.Point(123, 297)
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(113, 20)
+        Me.btnSave.TabIndex = 52
+        Me.btnSave.Text = "Save"
+        '
+        'lblTotalRecord
+        '
+        Me.lblTotalRecord.ForeColor = System.Drawing.Color.Red
+        Me.lblTotalRecord.Location = New System.Drawing.Point(5, 116)
+        Me.lblTotalRecord.Name = "lblTotalRecord"
+        Me.lblTotalRecord.Size = New System.Drawing.Size(34, 17)
+        Me.lblTotalRecord.Text = "0"
+        '
+        'lblStatus
+        '
+        Me.lblStatus.ForeColor = System.Drawing.Color.Red
+        Me.lblStatus.Location = New System.Drawing.Point(123, 6)
+        Me.lblStatus.Name = "lblStatus"
+        Me.lblStatus.Size = New System.Drawing.Size(88, 18)
+        Me.lblStatus.Text = "Please wait..."
+        Me.lblStatus.Visible = False
+        '
+        'cboLocationFrom
+        '
+        Me.cboLocationFrom.ForeColor = System.Drawing.Color.Red
+        Me.cboLocationFrom.Location = New System.Drawing.Point(98, 29)
+        Me.cboLocationFrom.Name = "cboLocationFrom"
+        Me.cboLocationFrom.Size = New System.Drawing.Size(138, 22)
+        Me.cboLocationFrom.TabIndex = 67
+        '
+        'Label4
+        '
+        Me.Label4.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.Label4.Location = New System.Drawing.Point(4, 31)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(88, 20)
+        Me.Label4.Text = "From Location:"
+        '
+        'Label5
+        '
+        Me.Label5.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.Label5.Location = New System.Drawing.Point(4, 59)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(75, 20)
+        Me.Label5.Text = "To Location:"
+        '
+        'cboLocationTo
+        '
+        Me.cboLocationTo.ForeColor = System.Drawing.Color.Red
+        Me.cboLocationTo.Location = New System.Drawing.Point(98, 57)
+        Me.cboLocationTo.Name = "cboLocationTo"
+        Me.cboLocationTo.Size = New System.Drawing.Size(138, 22)
+        Me.cboLocationTo.TabIndex = 67
+        '
+        'btnExpand
+        '
+        Me.btnExpand.Font = New System.Drawing.Font("Tahoma", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.btnExpand.Location = New System.Drawing.Point(219, 113)
+        Me.btnExpand.Name = "btnExpand"
+        Me.btnExpand.Size = New System.Drawing.Size(17, 20)
+        Me.btnExpand.TabIndex = 74
+        Me.btnExpand.Text = "^"
+        '
+        'frmStockTransfer
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
+        Me.AutoScroll = True
+        Me.ClientSize = New System.Drawing.Size(240, 320)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.btnExpand)
+        Me.Controls.Add(Me.cboLocationTo)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.cboLocationFrom)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.lblTotalRecord)
+        Me.Controls.Add(Me.lblStatus)
+        Me.Controls.Add(Me.gridView)
+        Me.Controls.Add(Me.dtpTranDate)
+        Me.Controls.Add(Me.lblDate)
+        Me.Controls.Add(Me.btnClose)
+        Me.Controls.Add(Me.btnSave)
+        Me.Controls.Add(Me.btnAddItem)
+        Me.Controls.Add(Me.lblTitle)
+        Me.Location = New System.Drawing.Point(0, 0)
+        Me.Name = "frmStockTransfer"
+        Me.Text = "PO Receipt"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents lblTitle As System.Windows.Forms.Label
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents btnAddItem As System.Windows.Forms.Button
+    Friend WithEvents dtpTranDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblDate As System.Windows.Forms.Label
+    Friend WithEvents gridView As System.Windows.Forms.DataGrid
+    Friend WithEvents DataGridTableStyle1 As System.Windows.Forms.DataGridTableStyle
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents colInternalID As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents colEdit As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents colItemNumber As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents colDescription As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents colAdjQtyBy As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents lblTotalRecord As System.Windows.Forms.Label
+    Friend WithEvents lblStatus As System.Windows.Forms.Label
+    Friend WithEvents cboLocationFrom As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents cboLocationTo As System.Windows.Forms.ComboBox
+    Friend WithEvents colRemove As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents btnExpand As System.Windows.Forms.Button
+End Class
