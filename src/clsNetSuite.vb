@@ -259,7 +259,7 @@ Public Class clsNetSuite
                 Exit While
             Else
                 ' Only the first status detail is checked for the retry message.
-                Dim strError As String = response.status.statusDetail(0).ToString
+                Dim strError As String = response.status.statusDetail(0).message
                 If IsRetry(strError, intRetryCnt) = True Then
                     intRetryCnt += 1
                 Else
@@ -283,7 +283,7 @@ Public Class clsNetSuite
             If response.status.isSuccess Then
                 Exit While
             Else
-                Dim strError As String = response.status.statusDetail(0).ToString
+                Dim strError As String = response.status.statusDetail(0).message
                 If IsRetry(strError, intRetryCnt) = True Then
                     intRetryCnt += 1
                 Else
@@ -308,7 +308,7 @@ Public Class clsNetSuite
             If response.status.isSuccess Then
                 Exit While
             Else
-                Dim strError As String = response.status.statusDetail(0).ToString
+                Dim strError As String = response.status.statusDetail(0).message
                 If IsRetry(strError, intRetryCnt) = True Then
                     intRetryCnt += 1
                 Else
@@ -333,7 +333,7 @@ Public Class clsNetSuite
             If response.status.isSuccess Then
                 Exit While
             Else
-                Dim strError As String = response.status.statusDetail(0).ToString
+                Dim strError As String = response.status.statusDetail(0).message
                 If IsRetry(strError, intRetryCnt) = True Then
                     intRetryCnt += 1
                 Else
@@ -358,7 +358,7 @@ Public Class clsNetSuite
             If response.status.isSuccess Then
                 Exit While
             Else
-                Dim strError As String = response.status.statusDetail(0).ToString
+                Dim strError As String = response.status.statusDetail(0).message
                 If IsRetry(strError, intRetryCnt) = True Then
                     intRetryCnt += 1
                 Else
@@ -382,7 +382,7 @@ Public Class clsNetSuite
             If response.status.isSuccess Then
                 Exit While
             Else
-                Dim strError As String = response.status.statusDetail(0).ToString
+                Dim strError As String = response.status.statusDetail(0).message
                 If IsRetry(strError, intRetryCnt) = True Then
                     intRetryCnt += 1
                 Else

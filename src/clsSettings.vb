@@ -27,6 +27,7 @@ Public Class clsSettings
     Public DatabaseFile As String = "\My Documents\Valtatia\Torbeno\Data.sdf"
     Public Device As String = "Intermec"
     Public NetSuiteAccount As String = "<NETSUITE_ACCOUNT_ID>"
+    Public NetSuiteURL As String = "https://webservices.netsuite.com/services/NetSuitePort_2016_1"
     Public NetSuiteLoginRole As String = "1013"
     Public NetSuiteLoginEmail As String = "stock.user@example.com"
     Public NetSuiteLoginPass As String = "<NETSUITE_PASSWORD>"

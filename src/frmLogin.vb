@@ -10,7 +10,8 @@ Public Class frmLogin
 
         lblCopyright.Text = g_strAssemblyCopyright
 
-        g_listEmployee.Insert(0, "Select...")
+        ' The list is kept between logins, so the placeholder is added only once.
+        If Not g_listEmployee.Contains("Select...") Then g_listEmployee.Insert(0, "Select...")
         cboEmployee.DataSource = g_listEmployee
 
         cboLocation.DataSource = g_listLocation
@@ -73,7 +74,7 @@ Public Class frmLogin
                 Me.DialogResult = Windows.Forms.DialogResult.OK
             Else
                 ' Only the first status detail is shown.
-                MessageBox.Show(loginResponse.status.statusDetail(0).ToString())
+                MessageBox.Show(loginResponse.status.statusDetail(0).message)
                 Exit Sub
             End If
 

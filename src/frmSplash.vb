@@ -59,7 +59,7 @@ Public Class frmSplash
                 Return True
             Else
                 ' Only the first status detail is shown.
-                MessageBox.Show(sessionResponse.status.statusDetail(0).ToString)
+                MessageBox.Show(sessionResponse.status.statusDetail(0).message)
                 Return False
             End If
 

@@ -27,6 +27,7 @@ Module mdlDeclaration
     Public g_strNetSuiteLoginPassword As String = "<NETSUITE_PASSWORD>"
     Public g_strNetSuiteLoginRoleID As String = "1013"
     Public g_strNetSuiteLoginAccount As String = "<NETSUITE_ACCOUNT_ID>"
+    Public g_strNetSuiteURL As String = "https://webservices.netsuite.com/services/NetSuitePort_2016_1"
 
     ''' <summary>
     ''' The receive and issue accounts share a default but are loaded from separate settings, so

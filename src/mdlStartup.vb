@@ -38,6 +38,7 @@ Module mdlStartup
         g_strNetSuiteLoginPassword = g_AppSettings.NetSuiteLoginPass
         g_strNetSuiteLoginRoleID = g_AppSettings.NetSuiteLoginRole
         g_strNetSuiteLoginAccount = g_AppSettings.NetSuiteAccount
+        g_strNetSuiteURL = g_AppSettings.NetSuiteURL
 
         g_strNetSuiteAdjInventotyStockReceiveAccID = g_AppSettings.NetSuiteAdjInventotyStockInAccID
         g_strNetSuiteAdjInventotyStockIssueAccID = g_AppSettings.NetSuiteAdjInventotyStockOutAccID
@@ -55,6 +56,8 @@ Module mdlStartup
     ''' </summary>
     Sub main()
         Try
+
+            System.Net.ServicePointManager.CertificatePolicy = New clsMyPolicy
 
             'Assembly information
             GetAssemblyVersion()
