@@ -120,10 +120,7 @@ Public Class ProgramEnvironment
     Private ReadOnly m_server As Process
 
     Public Sub New()
-        Dim listener As New TcpListener(Net.IPAddress.Loopback, 0)
-        listener.Start()
-        Port = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
-        listener.Stop()
+        Port = FreePort()
 
         DataDirectory = Path.Combine(Path.GetTempPath(), "torbeno-tests-" & Guid.NewGuid().ToString("N")) & "/"
         Directory.CreateDirectory(DataDirectory)
@@ -152,6 +149,13 @@ Public Class ProgramEnvironment
             End Try
         Loop
     End Sub
+
+    Public Shared Function FreePort() As Integer
+        Dim listener As New TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        FreePort = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+        listener.Stop()
+    End Function
 
     Public Shared ReadOnly Property StandInExe As String
         Get
