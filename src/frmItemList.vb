@@ -579,6 +579,7 @@ ShowResult:
                 m_intQtyOnOrder = dgItem.Item(dgItem.CurrentRowIndex, 2)
                 m_strItemNumber = dgItem.Item(dgItem.CurrentRowIndex, 3).ToString
                 m_strItemDescription = dgItem.Item(dgItem.CurrentRowIndex, 4).ToString
+                m_decItemCost = m_tbStock.Rows.Item(dgItem.CurrentRowIndex).Item("Cost")
                 m_strItemManufacturer = dgItem.Item(dgItem.CurrentRowIndex, 5).ToString
                 m_strItemBarcode = dgItem.Item(dgItem.CurrentRowIndex, 6).ToString
                 ' Column 7 is the NonInventory flag, so its negation means the item is stock.

@@ -84,6 +84,7 @@ Public Class frmStocktake
                     Using edititem As New frmStocktakeItem(drow(0))
                         Select Case edititem.ShowDialog()
                             Case Windows.Forms.DialogResult.OK
+                                clsDBStocktake.UpdateStock(New Guid(drow(0)("RecordID").ToString), New SqlCeParameter("@Quantity", drow(0)("Quantity")))
                         End Select
                     End Using
 
@@ -256,10 +257,10 @@ Public Class frmStocktake
                     ' one. Exit For leaves only the inner loop, so every page is still read.
                     Dim recordList As Record() = result.recordList
                     For i As Integer = 0 To recordList.Length - 1
-                        ' Only NonInventoryResaleItem records are taken. Any other item type is
-                        ' treated as not found.
-                        If TypeOf (recordList(i)) Is NonInventoryResaleItem Then 'Check the item type
-                            Dim item As NonInventoryResaleItem = CType(recordList(i), NonInventoryResaleItem)
+                        ' Only InventoryItem records are taken. Any other item type is treated as
+                        ' not found.
+                        If TypeOf (recordList(i)) Is InventoryItem Then 'Check the item type
+                            Dim item As InventoryItem = CType(recordList(i), InventoryItem)
 
                             Dim drow As DataRow = tbStock.NewRow
                             drow("InternalID") = item.internalId
@@ -408,6 +409,7 @@ Public Class frmStocktake
             Using edititem As New frmStocktakeItem(m_tbItemList.Rows(hit.Row))
                 Select Case edititem.ShowDialog()
                     Case Windows.Forms.DialogResult.OK
+                        clsDBStocktake.UpdateStock(New Guid(m_tbItemList.Rows(hit.Row)("RecordID").ToString), New SqlCeParameter("@Quantity", m_tbItemList.Rows(hit.Row)("Quantity")))
                 End Select
             End Using
 
@@ -415,6 +417,9 @@ Public Class frmStocktake
             'Remove the entire Item from the table
 
             Try
+                ' The grid may move its current row only after this event, so the tapped row is
+                ' made current first.
+                dgMain.CurrentRowIndex = hit.Row
                 ' CurrentRowIndex is negative when the grid has no current row.
                 Dim intCurRowIndex As Integer = dgMain.CurrentRowIndex
                 If intCurRowIndex < 0 Then
