@@ -257,10 +257,10 @@ Public Class frmStocktake
                     ' one. Exit For leaves only the inner loop, so every page is still read.
                     Dim recordList As Record() = result.recordList
                     For i As Integer = 0 To recordList.Length - 1
-                        ' Only InventoryItem records are taken. Any other item type is treated as
-                        ' not found.
-                        If TypeOf (recordList(i)) Is InventoryItem Then 'Check the item type
-                            Dim item As InventoryItem = CType(recordList(i), InventoryItem)
+                        ' Only NonInventoryResaleItem records are taken. Any other item type is
+                        ' treated as not found.
+                        If TypeOf (recordList(i)) Is NonInventoryResaleItem Then 'Check the item type
+                            Dim item As NonInventoryResaleItem = CType(recordList(i), NonInventoryResaleItem)
 
                             Dim drow As DataRow = tbStock.NewRow
                             drow("InternalID") = item.internalId

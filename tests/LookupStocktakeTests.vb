@@ -155,25 +155,25 @@ Public Class LookupStocktakeTests
                                                          i.txtQtyCount.Text = "5"
                                                          i.btnSave.PerformClick()
                                                      End Sub)
-                           g_ScannerIntermec.Scan("CABLE-TIE-200")
+                           g_ScannerIntermec.Scan("SUNDRY-FIXINGS")
                            Assert.Equal("Quantity has to be equal or greater than 0.", d.LastMessage)
                            countNext("6")
-                           g_ScannerIntermec.Scan(ConduitBarcode)
-                           Assert.Equal({"CONDUIT-20-GRY", "CABLE-TIE-200"}, ItemNumbers(f.dgMain))
-                           Assert.Equal(New Dictionary(Of String, String) From {{"CABLE-TIE-200", "5"}, {"CONDUIT-20-GRY", "6"}}, Counts())
+                           g_ScannerIntermec.Scan("9319001000037")
+                           Assert.Equal({"HIRE-EWP-DAY", "SUNDRY-FIXINGS"}, ItemNumbers(f.dgMain))
+                           Assert.Equal(New Dictionary(Of String, String) From {{"SUNDRY-FIXINGS", "5"}, {"HIRE-EWP-DAY", "6"}}, Counts())
 
                            ' A scan of a listed item and the grid's Edit both change its count.
                            countNext("8")
-                           g_ScannerIntermec.Scan("CABLE-TIE-200")
-                           Assert.Equal("8", Counts()("CABLE-TIE-200"))
+                           g_ScannerIntermec.Scan("SUNDRY-FIXINGS")
+                           Assert.Equal("8", Counts()("SUNDRY-FIXINGS"))
                            countNext("9")
                            Tap(f.dgMain, 1, 2)
-                           Assert.Equal("9", Counts()("CABLE-TIE-200"))
+                           Assert.Equal("9", Counts()("SUNDRY-FIXINGS"))
 
                            ' Remove takes the tapped row, not the grid's current one.
                            Tap(f.dgMain, 0, 3)
                            Assert.StartsWith("Remove Item?", d.LastMessage)
-                           Assert.Equal(New Dictionary(Of String, String) From {{"CABLE-TIE-200", "9"}}, Counts())
+                           Assert.Equal(New Dictionary(Of String, String) From {{"SUNDRY-FIXINGS", "9"}}, Counts())
 
                            g_ScannerIntermec.Scan("NO-SUCH-ITEM")
                            Assert.Equal("Item not found!", d.LastMessage)
