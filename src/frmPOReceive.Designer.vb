@@ -56,6 +56,7 @@ Partial Class frmPOReceive
         Me.gridView.Location = New System.Drawing.Point(5, 137)
         Me.gridView.Name = "gridView"
         Me.gridView.PreferredRowHeight = 60
+        Me.gridView.ReadOnly = True
         Me.gridView.RowHeadersVisible = False
         Me.gridView.Size = New System.Drawing.Size(234, 154)
         Me.gridView.TabIndex = 50

@@ -92,6 +92,7 @@ Partial Class frmPOSearch
     Me.gridView.Location = New System.Drawing.Point(5, 169)
     Me.gridView.Name = "gridView"
     Me.gridView.PreferredRowHeight = 50
+    Me.gridView.ReadOnly = True
     Me.gridView.RowHeadersVisible = False
     Me.gridView.Size = New System.Drawing.Size(232, 122)
     Me.gridView.TabIndex = 50

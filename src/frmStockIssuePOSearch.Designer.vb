@@ -87,6 +87,7 @@ Partial Class frmStockIssuePOSearch
         Me.gridView.Location = New System.Drawing.Point(5, 171)
         Me.gridView.Name = "gridView"
         Me.gridView.PreferredRowHeight = 50
+        Me.gridView.ReadOnly = True
         Me.gridView.RowHeadersVisible = False
         Me.gridView.Size = New System.Drawing.Size(232, 120)
         Me.gridView.TabIndex = 50
