@@ -90,6 +90,8 @@ Public Class frmCustomerList
             m_tbSource.Columns.Add(New DataColumn("InternalID", GetType(System.String)))
             m_tbSource.Columns.Add(New DataColumn("CustomerNumber", GetType(System.String)))
             m_tbSource.Columns.Add(New DataColumn("CustomerName", GetType(System.String)))
+            ' Bound while empty: a grid with no data source throws under Mono when it loses focus.
+            dgItem.DataSource = m_tbSource
 
             Scanner_Ini()
 

@@ -142,6 +142,8 @@ Public Class frmProjectList
             m_tbSource.Columns.Add(New DataColumn("JobName", GetType(String)))
             m_tbSource.Columns.Add(New DataColumn("DepartmentID", GetType(String)))
             m_tbSource.Columns.Add(New DataColumn("DepartmentName", GetType(String)))
+            ' Bound while empty: a grid with no data source throws under Mono when it loses focus.
+            dgItem.DataSource = m_tbSource
 
             Scanner_Ini()
 

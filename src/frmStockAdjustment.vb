@@ -325,6 +325,8 @@ Public Class frmStockAdjustment
             m_tbItemList.Columns.Add(New DataColumn("Description", System.Type.GetType("System.String")))
             m_tbItemList.Columns.Add(New DataColumn("QtyOnHand", System.Type.GetType("System.String")))
             m_tbItemList.Columns.Add(New DataColumn("AdjustQtyBy", System.Type.GetType("System.String")))
+            ' Bound while empty: a grid with no data source throws under Mono when it loses focus.
+            gridView.DataSource = m_tbItemList
 
             m_nlnLocationIsBinding = True
             cboLocation.DataSource = g_listLocation
@@ -601,6 +603,8 @@ Public Class frmStockAdjustment
         If hti.Type = DataGrid.HitTestType.Cell And hti.Column = 2 Then
             'Remove current row
             Try
+                ' The grid moves its current row to the tapped one only after MouseDown.
+                gridView.CurrentRowIndex = hti.Row
                 Dim iCurrentRowIndex As Integer = gridView.CurrentRowIndex
                 If iCurrentRowIndex < 0 Then Exit Sub
                 ' Grid cell indices follow the table style order: 0 InternalID (width 0, hidden),
@@ -718,11 +722,10 @@ Public Class frmStockAdjustment
                 listDept = g_listDepartment.FindAll(Function(col As clsDepartmentEntity) col.DepartmentName.StartsWith("R") Or col.InternalID = "-1")
                 cboDepartment.Enabled = True
                 nlnDefaultIndexDepartment = 3
-            ' Any other location resets the department to index 0, which Save rejects.
+            ' Any other location leaves only the "-1" entry at index 0, which Save rejects.
             Case Else
-                cboDepartment.SelectedIndex = 0
+                listDept = g_listDepartment.FindAll(Function(col As clsDepartmentEntity) col.InternalID = "-1")
                 cboDepartment.Enabled = False
-                Return
         End Select
         cboDepartment.DataSource = listDept
         cboDepartment.DisplayMember = "DepartmentName"

@@ -264,6 +264,8 @@ Public Class frmStockTransfer
             m_tbItemList.Columns.Add(New DataColumn("Description", GetType(System.String)))
             m_tbItemList.Columns.Add(New DataColumn("QtyOnHand", GetType(System.String)))
             m_tbItemList.Columns.Add(New DataColumn("AdjustQtyBy", GetType(System.String)))
+            ' Bound while empty: a grid with no data source throws under Mono when it loses focus.
+            gridView.DataSource = m_tbItemList
 
             cboLocationFrom.DataSource = g_listLocation
             cboLocationFrom.DisplayMember = "LocationName"
@@ -411,6 +413,8 @@ Public Class frmStockTransfer
         ElseIf hti.Type = DataGrid.HitTestType.Cell And hti.Column = 2 Then
             'Remove Item
             Try
+                ' The grid moves its current row to the tapped one only after MouseDown.
+                gridView.CurrentRowIndex = hti.Row
                 Dim intRowIndex As Integer = gridView.CurrentRowIndex
                 If intRowIndex >= 0 Then
 
