@@ -505,6 +505,8 @@ ShowResult:
             'Step 4 : DataGrid Setting
             '-------------------------------------------------
             Me.InitialDataGridStyle()
+            ' Bound while empty: a grid with no data source throws under Mono when it loses focus.
+            Me.dgItem.DataSource = m_tbStock
 
             '=================================================
             'Step 5 : Initialise Connection to NetSuite
