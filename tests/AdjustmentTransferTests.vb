@@ -294,13 +294,6 @@ Public Class AdjustmentTransferTests
         f.btnOk.PerformClick()
     End Sub
 
-    ''' <summary>A tap on a cell of the grid, as the handheld's stylus gives it.</summary>
-    Private Shared Sub Tap(ByVal grid As DataGrid, ByVal intRow As Integer, ByVal intColumn As Integer)
-        Dim rc As Rectangle = grid.GetCellBounds(intRow, intColumn)
-        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-            .Invoke(grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, rc.X + 2, rc.Y + 2, 0)})
-    End Sub
-
     ''' <summary>A tap on a list that is still empty, then on another control.</summary>
     Private Shared Sub TapEmptyList(ByVal grid As DataGrid, ByVal nextControl As Control)
         grid.Focus()

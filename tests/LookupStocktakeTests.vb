@@ -205,10 +205,4 @@ Public Class LookupStocktakeTests
     Private Shared Function Counts() As Dictionary(Of String, String)
         Return clsDBStocktake.GetStocktake().Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r("ItemNumber")), Function(r) CStr(r("Quantity")))
     End Function
-
-    ''' <summary>Taps a cell of the grid, as a stylus does.</summary>
-    Private Shared Sub Tap(ByVal grid As DataGrid, ByVal intRow As Integer, ByVal intColumn As Integer)
-        Dim r As Rectangle = grid.GetCellBounds(intRow, intColumn)
-        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)})
-    End Sub
 End Class

@@ -25,7 +25,7 @@ Public Class PurchaseOrderTests
                                                  PickNext(d, "2")
                                                  g_ScannerIntermec.Scan("CABLE-2.5-RED")
                                                  PickNext(d, "3")
-                                                 Tap(f.gridView, 1)
+                                                 Tap(f.gridView, 1, 0)
                                                  f.txtDeliveryNumber.Text = "DN-5001"
                                                  f.btnSave.PerformClick()
                                              End Sub)
@@ -58,7 +58,7 @@ Public Class PurchaseOrderTests
                                                  Dim tbReceive As DataTable = CType(r.gridView.DataSource, DataTable)
                                                  Assert.Equal({"CABLE-4.0-RED", "CABLE-CUSTOM-CUT"}, Column(tbReceive, "ItemNumber"))
                                                  ' A tap below the lines (the grid shows no new-row line) picks nothing.
-                                                 Tap(r.gridView, 2)
+                                                 Tap(r.gridView, 2, 0)
                                                  r.btnSave.PerformClick()
                                                  Assert.Equal("Please enter Delivery no for this Receive PO", d.LastMessage)
                                                  r.btnReceiveAll.PerformClick()
@@ -144,14 +144,6 @@ Public Class PurchaseOrderTests
                                       i.txtReceiveQty.Text = strQuantity
                                       i.btnSave.PerformClick()
                                   End Sub)
-    End Sub
-
-    ''' <summary>Taps the first column of a grid line (or where a line past the last would be).</summary>
-    Private Shared Sub Tap(ByVal grid As DataGrid, ByVal intRow As Integer)
-        Dim intLast As Integer = Math.Min(intRow, CType(grid.DataSource, DataTable).Rows.Count - 1)
-        Dim cell As Rectangle = grid.GetCellBounds(intLast, 0)
-        cell.Offset(0, (intRow - intLast) * cell.Height)
-        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2, 0)})
     End Sub
 
     ''' <summary>The PO's lines as the Receive PO screen finds them.</summary>

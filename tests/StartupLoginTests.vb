@@ -135,7 +135,7 @@ Public Class StartupLoginTests
         Ui.Run(Sub()
                    Dim intLogins As Integer = 0
                    Using d As New Dialogs
-                       d.On(Of frmLogin)(Sub(f) LogInAs(f, d))
+                       d.On(Of frmLogin)(Sub(f) Program.LogInAs(f, TestData.Location))
                        d.On(Of frmMenu)(Sub(m)
                                             Assert.Equal(TestData.BarcodeUser, m.lblEmployee.Text)
                                             Assert.Equal(TestData.Location, m.lblLocation.Text)
@@ -149,12 +149,6 @@ Public Class StartupLoginTests
                        Assert.Empty(d.Messages)
                    End Using
                End Sub)
-    End Sub
-
-    Private Shared Sub LogInAs(ByVal f As frmLogin, ByVal d As Dialogs)
-        f.cboEmployee.SelectedIndex = f.cboEmployee.FindStringExact(TestData.BarcodeUser)
-        f.cboLocation.SelectedIndex = f.cboLocation.FindStringExact(TestData.Location)
-        f.btnOK.PerformClick()
     End Sub
 
     <Fact>

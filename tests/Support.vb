@@ -201,11 +201,28 @@ Public Module Program
         If Not m_blnStarted Then StartUp()
         Using d As New Dialogs, f As New Valtatia.Torbeno.frmLogin
             f.Show()
-            f.cboEmployee.SelectedIndex = 1
-            f.cboLocation.SelectedIndex = f.cboLocation.FindStringExact(strLocation)
-            f.btnOK.PerformClick()
+            LogInAs(f, strLocation)
             Assert.Equal(DialogResult.OK, f.DialogResult)
         End Using
+    End Sub
+
+    ''' <summary>Picks the barcode user and the location on a login screen and presses OK.</summary>
+    Public Sub LogInAs(ByVal f As Valtatia.Torbeno.frmLogin, ByVal strLocation As String)
+        f.cboEmployee.SelectedIndex = f.cboEmployee.FindStringExact(TestData.BarcodeUser)
+        f.cboLocation.SelectedIndex = f.cboLocation.FindStringExact(strLocation)
+        f.btnOK.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Taps a cell of a grid bound to a table, as a stylus does; a row past the last taps where the
+    ''' next line would be.
+    ''' </summary>
+    Public Sub Tap(ByVal grid As DataGrid, ByVal intRow As Integer, ByVal intColumn As Integer)
+        Dim intLast As Integer = Math.Min(intRow, CType(grid.DataSource, DataTable).Rows.Count - 1)
+        Dim cell As Rectangle = grid.GetCellBounds(intLast, intColumn)
+        cell.Offset(0, (intRow - intLast) * cell.Height)
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance) _
+            .Invoke(grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2, 0)})
     End Sub
 
     ''' <summary>Clicks a control that has no PerformClick, such as a picture.</summary>
