@@ -39,4 +39,4 @@ UPDATE_PID=$!
 trap 'kill $NETSUITE_PID $UPDATE_PID 2>/dev/null' EXIT
 sleep 2
 
-MONO_IOMAP=all mono "$BIN/Valtatia.Torbeno.exe"
+MONO_IOMAP=all FONTCONFIG_FILE="$PWD/fonts.conf" mono "$BIN/Valtatia.Torbeno.exe"
