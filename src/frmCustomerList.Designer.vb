@@ -93,6 +93,7 @@ Partial Class frmCustomerList
         Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colCustomerNumber)
         Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colCustomerName)
         Me.DataGridTableStyle1.MappingName = "tbCustomer"
+        Me.DataGridTableStyle1.ReadOnly = True
         '
         'colInternalID
         '

@@ -89,6 +89,7 @@ Partial Class frmItemList
         'DataGridTableStyle1
         '
         Me.DataGridTableStyle1.MappingName = "tbStock"
+        Me.DataGridTableStyle1.ReadOnly = True
         '
         'txtItemNo
         '

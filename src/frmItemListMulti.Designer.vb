@@ -75,6 +75,7 @@ Partial Class frmItemListMulti
         Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colCost)
         Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colQty)
         Me.DataGridTableStyle1.MappingName = "tbStock"
+        Me.DataGridTableStyle1.ReadOnly = True
         '
         'coldItemID
         '

@@ -154,7 +154,13 @@ Public Class frmPOReceive
                 End If
             Next
 
+            ' Mono's read-only grid fails to take the focus while its list is empty (every line
+            ' received) unless the list refuses new rows; it never gets new rows here.
+            m_tbPOItemReceiveList.DefaultView.AllowNew = False
             gridView.DataSource = m_tbPOItemReceiveList
+            ' Mono's grid puts an edit box over the current cell, which would take the tap on
+            ' Select; the handheld's grid has none, so it is kept hidden.
+            AddHandler colReceive.TextBox.VisibleChanged, Sub(box As Object, args As EventArgs) CType(box, Control).Visible = False
             lblTotalRecord.Text = m_tbPOItemReceiveList.Rows.Count
             lblPONumber.Text = m_strPONumber
         Catch ex As Exception

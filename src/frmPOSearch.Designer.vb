@@ -92,7 +92,6 @@ Partial Class frmPOSearch
     Me.gridView.Location = New System.Drawing.Point(5, 169)
     Me.gridView.Name = "gridView"
     Me.gridView.PreferredRowHeight = 50
-    Me.gridView.ReadOnly = True
     Me.gridView.RowHeadersVisible = False
     Me.gridView.Size = New System.Drawing.Size(232, 122)
     Me.gridView.TabIndex = 50
@@ -105,6 +104,7 @@ Partial Class frmPOSearch
     Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colQuantity)
     Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colRemaining)
     Me.DataGridTableStyle1.MappingName = "tbPOItemList"
+    Me.DataGridTableStyle1.ReadOnly = True
     '
     'colItem
     '

@@ -183,6 +183,8 @@ Public Class frmPOSearch
       m_tbPOItemList.Columns.Add(New System.Data.DataColumn("Quantity", GetType(System.String)))
       m_tbPOItemList.Columns.Add(New System.Data.DataColumn("Received", GetType(System.String)))
       m_tbPOItemList.Columns.Add(New System.Data.DataColumn("Remaining", GetType(System.String)))
+      ' Bound while empty: a grid with no data source throws under Mono when it loses focus.
+      gridView.DataSource = m_tbPOItemList
 
       ' Service preferences are set once, before any search runs.
       Call clsNetSuite.SetServicePreferences()

@@ -99,6 +99,7 @@ Partial Class frmProjectList
         Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colDepartmentID)
         Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colDepartmentName)
         Me.DataGridTableStyle1.MappingName = "tbJob"
+        Me.DataGridTableStyle1.ReadOnly = True
         '
         'colInternalID
         '

@@ -135,6 +135,7 @@ Partial Class frmStockAdjustment
         Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colQtyOnHand)
         Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colAdjQtyBy)
         Me.DataGridTableStyle1.MappingName = "tbItemList"
+        Me.DataGridTableStyle1.ReadOnly = True
         '
         'colInternalID
         '

@@ -327,6 +327,10 @@ Public Class frmStockAdjustment
             m_tbItemList.Columns.Add(New DataColumn("AdjustQtyBy", System.Type.GetType("System.String")))
             ' Bound while empty: a grid with no data source throws under Mono when it loses focus.
             gridView.DataSource = m_tbItemList
+            ' Mono's grid puts an edit box over the current cell, which would take the next tap on
+            ' Edit or Remove; the handheld's grid has none, so it is kept hidden.
+            AddHandler colEdit.TextBox.VisibleChanged, Sub(box As Object, args As EventArgs) CType(box, Control).Visible = False
+            AddHandler colRemove.TextBox.VisibleChanged, Sub(box As Object, args As EventArgs) CType(box, Control).Visible = False
 
             m_nlnLocationIsBinding = True
             cboLocation.DataSource = g_listLocation

@@ -87,7 +87,6 @@ Partial Class frmStockIssuePOSearch
         Me.gridView.Location = New System.Drawing.Point(5, 171)
         Me.gridView.Name = "gridView"
         Me.gridView.PreferredRowHeight = 50
-        Me.gridView.ReadOnly = True
         Me.gridView.RowHeadersVisible = False
         Me.gridView.Size = New System.Drawing.Size(232, 120)
         Me.gridView.TabIndex = 50
@@ -96,6 +95,7 @@ Partial Class frmStockIssuePOSearch
         'DataGridTableStyle1
         '
         Me.DataGridTableStyle1.MappingName = "tbPOItemList"
+        Me.DataGridTableStyle1.ReadOnly = True
         '
         'btnClose
         '

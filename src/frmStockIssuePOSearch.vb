@@ -258,6 +258,8 @@ Public Class frmStockIssuePOSearch
 
             ' Set up datagrid
             Me.InitialDataGridStyle()
+            ' Bound while empty: a grid with no data source throws under Mono when it loses focus.
+            Me.gridView.DataSource = Me.m_tbPOItemList
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error")
         Finally

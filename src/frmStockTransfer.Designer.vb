@@ -104,6 +104,7 @@ Partial Class frmStockTransfer
         Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colDescription)
         Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colAdjQtyBy)
         Me.DataGridTableStyle1.MappingName = "tbItemList"
+        Me.DataGridTableStyle1.ReadOnly = True
         '
         'colInternalID
         '

@@ -266,6 +266,10 @@ Public Class frmStockTransfer
             m_tbItemList.Columns.Add(New DataColumn("AdjustQtyBy", GetType(System.String)))
             ' Bound while empty: a grid with no data source throws under Mono when it loses focus.
             gridView.DataSource = m_tbItemList
+            ' Mono's grid puts an edit box over the current cell, which would take the next tap on
+            ' Edit or Remove; the handheld's grid has none, so it is kept hidden.
+            AddHandler colEdit.TextBox.VisibleChanged, Sub(box As Object, args As EventArgs) CType(box, Control).Visible = False
+            AddHandler colRemove.TextBox.VisibleChanged, Sub(box As Object, args As EventArgs) CType(box, Control).Visible = False
 
             cboLocationFrom.DataSource = g_listLocation
             cboLocationFrom.DisplayMember = "LocationName"

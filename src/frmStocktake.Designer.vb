@@ -111,6 +111,7 @@ Partial Class frmStocktake
         Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colDescription)
         Me.DataGridTableStyle1.GridColumnStyles.Add(Me.colPrice)
         Me.DataGridTableStyle1.MappingName = "tbItemList"
+        Me.DataGridTableStyle1.ReadOnly = True
         '
         'colInternalID
         '

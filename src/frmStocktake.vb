@@ -359,6 +359,10 @@ Public Class frmStocktake
 
             'Bind the table to the datagrid
             dgMain.DataSource = m_tbItemList
+            ' Mono's grid puts an edit box over the current cell, which would take the next tap on
+            ' Edit or Remove; the handheld's grid has none, so it is kept hidden.
+            AddHandler colEdit.TextBox.VisibleChanged, Sub(box As Object, args As EventArgs) CType(box, Control).Visible = False
+            AddHandler colRemove.TextBox.VisibleChanged, Sub(box As Object, args As EventArgs) CType(box, Control).Visible = False
             lblTotalRecord.Text = m_tbItemList.Rows.Count.ToString
 
             ' Assigning DataSource raises SelectedIndexChanged. The flag makes the handler ignore

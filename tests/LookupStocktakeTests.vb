@@ -135,6 +135,36 @@ Public Class LookupStocktakeTests
     End Sub
 
     <Fact>
+    Public Sub TappingAndTypingIntoTheItemListChangesNoItem()
+        Ui.Run(Sub()
+                   Program.LogIn(TestData.Location)
+                   Using d As New Dialogs, f As New frmItemList(True, TestData.LocationID)
+                       f.Show()
+                       Try
+                           f.txtItemNo.Text = "CABLE"
+                           f.btnSearch.PerformClick()
+                           Dim items As String() = ItemNumbers(f.dgItem)
+                           ' A tap on a cell opens Mono's edit box there; a key typed into it arrives
+                           ' as WM_CHAR (&H102).
+                           Dim box As TextBox = CType(f.dgItem.TableStyles(0).GridColumnStyles(3), DataGridTextBoxColumn).TextBox
+                           For Each intRow As Integer In {0, items.Length}
+                               Tap(f.dgItem, intRow, 3)
+                               GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance) _
+                                   .Invoke(box, New Object() {System.Windows.Forms.Message.Create(box.Handle, &H102, New IntPtr(AscW("7"c)), IntPtr.Zero)})
+                               Application.DoEvents()
+                           Next
+                           Tap(f.dgItem, 0, 1)
+                           Application.DoEvents()
+                           Assert.Equal(items, ItemNumbers(f.dgItem))
+                           Assert.Empty(d.Messages)
+                       Finally
+                           f.Close()
+                       End Try
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub StocktakeRefusesANegativeCountAndItsEditsAndRemovalsReachTheDatabase()
         Ui.Run(Sub()
                    Program.LogIn(TestData.Location)

@@ -138,6 +138,32 @@ Public Class PurchaseOrderTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AnEmptyPOListTakesAndLosesTheFocus()
+        Ui.Run(Sub()
+                   Program.LogIn(TestData.Location)
+                   Using d As New Dialogs, f As New frmPOSearch, g As New frmStockIssuePOSearch
+                       f.Show()
+                       g.Show()
+                       Try
+                           For Each strPONumber As String In {"", "PO9999"}
+                               f.txtPoNumber.Text = strPONumber
+                               g.txtPoNumber.Text = strPONumber
+                               If strPONumber <> "" Then f.btnSearch.PerformClick() : g.btnSearch.PerformClick()
+                               f.gridView.Focus()
+                               f.txtPoNumber.Focus()
+                               g.gridView.Focus()
+                               g.txtPoNumber.Focus()
+                           Next
+                           Assert.Equal("PO Number Not found!", f.lblPOStatus.Text)
+                       Finally
+                           f.Close()
+                           g.Close()
+                       End Try
+                   End Using
+               End Sub)
+    End Sub
+
     ''' <summary>Enters the quantity in the next PO item dialog that opens.</summary>
     Private Shared Sub PickNext(ByVal d As Dialogs, ByVal strQuantity As String)
         d.On(Of frmPOItemReceive)(Sub(i)
