@@ -80,6 +80,7 @@ Partial Class frmCustomerList
         '
         'dgItem
         '
+        Me.dgItem.AllowSorting = False
         Me.dgItem.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.dgItem.Location = New System.Drawing.Point(4, 88)
         Me.dgItem.Name = "dgItem"

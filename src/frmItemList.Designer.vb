@@ -78,6 +78,7 @@ Partial Class frmItemList
         '
         'dgItem
         '
+        Me.dgItem.AllowSorting = False
         Me.dgItem.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.dgItem.Location = New System.Drawing.Point(4, 113)
         Me.dgItem.Name = "dgItem"

@@ -59,6 +59,7 @@ Partial Class frmItemListMulti
         '
         'dgItem
         '
+        Me.dgItem.AllowSorting = False
         Me.dgItem.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.dgItem.Location = New System.Drawing.Point(4, 67)
         Me.dgItem.Name = "dgItem"

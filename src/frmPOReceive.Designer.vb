@@ -52,6 +52,7 @@ Partial Class frmPOReceive
         '
         'gridView
         '
+        Me.gridView.AllowSorting = False
         Me.gridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.gridView.Location = New System.Drawing.Point(5, 137)
         Me.gridView.Name = "gridView"

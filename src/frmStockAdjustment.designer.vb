@@ -116,6 +116,7 @@ Partial Class frmStockAdjustment
         '
         'gridView
         '
+        Me.gridView.AllowSorting = False
         Me.gridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.gridView.Location = New System.Drawing.Point(5, 192)
         Me.gridView.Name = "gridView"

@@ -83,6 +83,7 @@ Partial Class frmStockIssuePOSearch
         '
         'gridView
         '
+        Me.gridView.AllowSorting = False
         Me.gridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.gridView.Location = New System.Drawing.Point(5, 171)
         Me.gridView.Name = "gridView"

@@ -86,6 +86,7 @@ Partial Class frmStockTransfer
         '
         'gridView
         '
+        Me.gridView.AllowSorting = False
         Me.gridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.gridView.Location = New System.Drawing.Point(5, 139)
         Me.gridView.Name = "gridView"

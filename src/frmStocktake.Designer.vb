@@ -91,6 +91,7 @@ Partial Class frmStocktake
         '
         'dgMain
         '
+        Me.dgMain.AllowSorting = False
         Me.dgMain.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.dgMain.Location = New System.Drawing.Point(5, 139)
         Me.dgMain.Name = "dgMain"

@@ -272,6 +272,30 @@ Public Class AdjustmentTransferTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ATappedColumnHeaderLeavesTheLinesInTheOrderTheyWereScanned()
+        Ui.Run(Sub()
+                   Program.LogIn(TestData.Location)
+                   Using d As New Dialogs
+                       d.On(Of frmInputValue)(Sub(f) Answer(f, "3"))
+                       d.On(Of frmInputValue)(Sub(f) Answer(f, "5"))
+                       d.On(Of frmInputValue)(Sub(f)
+                                                  Assert.Equal("3", f.txtInputValue.Text)
+                                                  f.btnCancel.PerformClick()
+                                              End Sub)
+                       WithForm(New frmStockAdjustment(False),
+                                Sub(f)
+                                    Scan("9310002000010")
+                                    Scan("9310001000028")
+                                    ' The Item Number header, then Edit on the first line.
+                                    Tap(f.gridView, -1, 3)
+                                    Assert.Equal("SWITCH-1G-WHT", f.gridView(0, 3))
+                                    Tap(f.gridView, 0, 1)
+                                End Sub)
+                   End Using
+               End Sub)
+    End Sub
+
 #Region "Helpers"
 
     ''' <summary>Shows the form and closes it afterwards, which unhooks its handler from the shared scanner.</summary>

@@ -215,14 +215,14 @@ Public Module Program
 
     ''' <summary>
     ''' Taps a cell of a grid bound to a table, as a stylus does; a row past the last taps where the
-    ''' next line would be.
+    ''' next line would be, and row -1 taps the column's header.
     ''' </summary>
     Public Sub Tap(ByVal grid As DataGrid, ByVal intRow As Integer, ByVal intColumn As Integer)
         Dim intLast As Integer = Math.Min(intRow, CType(grid.DataSource, DataTable).Rows.Count - 1)
-        Dim cell As Rectangle = grid.GetCellBounds(intLast, intColumn)
-        cell.Offset(0, (intRow - intLast) * cell.Height)
+        Dim cell As Rectangle = grid.GetCellBounds(Math.Max(intLast, 0), intColumn)
+        Dim intY As Integer = If(intRow < 0, cell.Y - 3, cell.Y + (intRow - intLast) * cell.Height + cell.Height \ 2)
         GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance) _
-            .Invoke(grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2, 0)})
+            .Invoke(grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, cell.X + cell.Width \ 2, intY, 0)})
     End Sub
 
     ''' <summary>Clicks a control that has no PerformClick, such as a picture.</summary>
