@@ -56,7 +56,7 @@ Public Class clsSettings
     End Property 'SettingsFile
 
     ''' <summary>
-    ''' FileMode.Create truncates an existing file before writing. Errors are not reported to the
+    ''' FileMode.Create truncates an existing file before writing. Errors are passed on to the
     ''' caller.
     ''' </summary>
     Public Sub SaveSettings()
@@ -76,7 +76,7 @@ Public Class clsSettings
                 configFile.Close()
             End Using
         Catch
-
+            Throw
         End Try
     End Sub 'SaveSettings
     ''' <summary>
@@ -97,7 +97,7 @@ Public Class clsSettings
                 configFile.Close()
             End Using
         Catch
-
+            Throw
         End Try
     End Sub 'SaveSettings
 
