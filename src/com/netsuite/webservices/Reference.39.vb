@@ -747,15 +747,6 @@ Namespace com.netsuite.webservices
             End Set
         End Property
 
-        Public Property subsidiary() As SearchMultiSelectField
-            Get
-                Return Me.subsidiaryField
-            End Get
-            Set
-                Me.subsidiaryField = value
-            End Set
-        End Property
-
         Public Property item() As SearchMultiSelectField
             Get
                 Return Me.itemField
@@ -879,6 +870,15 @@ Namespace com.netsuite.webservices
             End Get
             Set
                 Me.setupTimeField = value
+            End Set
+        End Property
+
+        Public Property subsidiary() As SearchMultiSelectField
+            Get
+                Return Me.subsidiaryField
+            End Get
+            Set
+                Me.subsidiaryField = value
             End Set
         End Property
 
