@@ -272,7 +272,7 @@ Public Class clsNetSuite
     End Function
 
     ''' <summary>
-    ''' Returns only the first page. Callers fetch later pages with searchMoreWithId.
+    ''' Returns only the first page. Callers fetch later pages with SearchMoreRecord.
     ''' </summary>
     Public Shared Function SearchRecord(ByVal objSearch As com.netsuite.webservices.SearchRecord) As com.netsuite.webservices.SearchResult
         Dim intRetryCnt As Integer = 0
@@ -292,6 +292,18 @@ Public Class clsNetSuite
             End If
         End While
 
+        Return response
+    End Function
+
+    ''' <summary>
+    ''' Fetches a later page of a search. A page that fails ends the search with an error, so a
+    ''' list is never shown with pages missing.
+    ''' </summary>
+    Public Shared Function SearchMoreRecord(ByVal strSearchId As String, ByVal intPageIndex As Integer) As com.netsuite.webservices.SearchResult
+        Dim response As com.netsuite.webservices.SearchResult = g_netSuiteService.searchMoreWithId(strSearchId, intPageIndex)
+        If response Is Nothing OrElse response.status Is Nothing OrElse Not response.status.isSuccess Then
+            Throw New Exception("The search could not load all result pages. Please try again.")
+        End If
         Return response
     End Function
 

@@ -182,7 +182,7 @@ Public Class frmCustomerList
 
                         ' Guards the last pass so no request is made past the final page.
                         If searchResult.pageIndex < searchResult.totalPages Then
-                            searchResult = g_netSuiteService.searchMoreWithId(searchResult.searchId, i + 1)
+                            searchResult = clsNetSuite.SearchMoreRecord(searchResult.searchId, i + 1)
                         End If
                     Next
                 End If
