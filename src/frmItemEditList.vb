@@ -402,6 +402,9 @@ Public Class frmItemEditList
             m_strItemNumber = dgItem.Item(dgItem.CurrentRowIndex, 3).ToString
             m_strItemDescription = dgItem.Item(dgItem.CurrentRowIndex, 4).ToString
             m_strItemManufacturer = dgItem.Item(dgItem.CurrentRowIndex, 5).ToString
+            ' Barcode and Cost have no grid column, so they are read from the bound table's view.
+            m_strItemBarcode = m_tbStock.DefaultView(dgItem.CurrentRowIndex)("Barcode").ToString
+            m_decItemCost = CType(m_tbStock.DefaultView(dgItem.CurrentRowIndex)("Cost"), Decimal)
 
             ' Setting DialogResult closes the modal form, so Closing still runs and detaches the
             ' scanner.
