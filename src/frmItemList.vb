@@ -20,6 +20,7 @@ Public Class frmItemList
     Private m_strDefaultLocationID As String
     Private m_blnInventoryItem As Boolean
     Private m_blnSelect As Boolean = False
+    Private m_brushNonInventory As New SolidBrush(Color.Red)
 
     '=================================================
     'DataGrid Columns
@@ -337,9 +338,10 @@ Public Class frmItemList
 LoopPoint:
             result = clsNetSuite.SearchRecord(srch)
 
-            ' A failed search jumps to the display step without a message. The table was already
+            ' A failed search shows a message and jumps to the display step. The table was already
             ' cleared, so the grid shows no rows and the count shows 0.
             If Not result.status.isSuccess Then
+                MessageBox.Show("The item search was not successful.", "Error")
                 GoTo ShowResult
             End If
 
@@ -644,7 +646,7 @@ ShowResult:
         ' e.Row indexes m_tbStock directly. Because every column is wired to this handler, a
         ' non-inventory item is painted red across the whole row.
         If CBool(Me.m_tbStock.Rows.Item(e.Row).Item("NonInventory")) Then
-            e.ForeBrush = New SolidBrush(Color.Red)
+            e.ForeBrush = m_brushNonInventory
         End If
     End Sub
 
