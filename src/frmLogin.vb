@@ -92,8 +92,9 @@ Public Class frmLogin
         Using frmAP As New frmAdminPass
             ' Settings open only after the password dialog returns OK.
             If frmAP.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Dim objfrmSetting As New frmSettings
-                objfrmSetting.ShowDialog()
+                Using objfrmSetting As New frmSettings
+                    objfrmSetting.ShowDialog()
+                End Using
 
             End If
         End Using
