@@ -1,4 +1,5 @@
 Imports Intermec.DataCollection
+Imports System.Collections.Generic
 
 ''' <summary>
 ''' Receives goods against one purchase order. Lines with stock still to come are copied into a
@@ -17,6 +18,7 @@ Public Class frmPOReceive
     Private m_blnExpanded As Boolean = False
     Private m_strMemo As String = ""
     Private m_strLocationID As String = ""
+    Private m_blnSaving As Boolean = False
 
 #Region "Procedure/Function Manage Scanner Control"
     Private Sub Scanner_Ini()
@@ -30,6 +32,7 @@ Public Class frmPOReceive
 
         Dim strBarcode As String = ""
         Dim rowPOItem As DataRow()
+        Dim blnScannerOff As Boolean = False
 
         Try
             strBarcode = bre.strDataBuffer
@@ -38,6 +41,7 @@ Public Class frmPOReceive
                 ' Detached while the dialog is open so scans in between do not re-enter this
                 ' handler; EnableScanner below reattaches it.
                 DisableScanner()
+                blnScannerOff = True
 
                 'check if item is belong to this PO
                 rowPOItem = m_tbPOItemReceiveList.Select("Barcode ='" & Replace(strBarcode, "'", "''") & "' AND Barcode <>''")
@@ -60,10 +64,14 @@ Public Class frmPOReceive
                 End If
 
                 EnableScanner()
+                blnScannerOff = False
             End If
         Catch ex As Exception
             MsgBox("ScannerRead() : " & ex.ToString)
         Finally
+            If blnScannerOff Then
+                EnableScanner()
+            End If
             Cursor.Current = Cursors.Default
         End Try
     End Sub
@@ -198,6 +206,8 @@ Public Class frmPOReceive
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        If m_blnSaving Then Exit Sub
+        m_blnSaving = True
         Try
             Dim drResponse As com.netsuite.webservices.ReadResponse
             Dim ns_initRecord As com.netsuite.webservices.InitializeRecord
@@ -211,6 +221,8 @@ Public Class frmPOReceive
             Dim strInternalID As String
             Dim strDeliveryNo As String
             Dim newItemReceipt As com.netsuite.webservices.ItemReceipt
+            Dim lstUsedRows As New List(Of DataRow)
+            Dim rowUsed As DataRow
 
             Try
                 'Check delivery no
@@ -255,7 +267,17 @@ Public Class frmPOReceive
                         strInternalID = ns_itemReceiptItem.item.internalId
 
                         'Find quantity to receive
-                        rowItemRecieves = m_tbPOItemReceiveList.Select("InternalID='" & Replace(strInternalID, "'", "''") & "' AND Quantity > 0")
+                        ' The receipt's lines follow the PO lines still to receive, as the list
+                        ' does, so an item on two lines takes its list rows in turn.
+                        rowItemRecieves = m_tbPOItemReceiveList.Select("InternalID='" & Replace(strInternalID, "'", "''") & "'")
+                        rowUsed = Nothing
+                        For Each rowCandidate As DataRow In rowItemRecieves
+                            If Not lstUsedRows.Contains(rowCandidate) Then
+                                rowUsed = rowCandidate
+                                lstUsedRows.Add(rowUsed)
+                                Exit For
+                            End If
+                        Next
 
                         ns_itemReceiptItem.itemReceiveSpecified = True
                         rdLocation = New com.netsuite.webservices.RecordRef
@@ -263,9 +285,9 @@ Public Class frmPOReceive
                         rdLocation.internalId = m_strLocationID
                         ns_itemReceiptItem.location = rdLocation
 
-                        If rowItemRecieves.Count > 0 Then
+                        If rowUsed IsNot Nothing AndAlso CDbl(rowUsed("Quantity")) > 0 Then
                             'If employee want to receive this item
-                            ns_itemReceiptItem.quantity = CDbl(rowItemRecieves(0)("Quantity"))
+                            ns_itemReceiptItem.quantity = CDbl(rowUsed("Quantity"))
                             ns_itemReceiptItem.itemReceive = True
                         Else
                             'If employee does not want to receive this item
@@ -308,6 +330,7 @@ Public Class frmPOReceive
         Finally
             ' Also runs after the early exit for a missing delivery number.
             lblStatus.Visible = False
+            m_blnSaving = False
             Application.DoEvents()
         End Try
     End Sub
