@@ -64,6 +64,7 @@ Public Class frmPOSearch
       ' Rows from the previous PO are cleared first, so a failed or empty search leaves the grid
       ' empty and Receive disabled.
       m_tbPOItemList.Rows.Clear()
+      btnReceive.Enabled = False
 
       Dim strPoNumber As String = txtPoNumber.Text.Trim
       If strPoNumber.Length = 0 Then
