@@ -228,10 +228,11 @@ Public Class frmProjectList
                             myRow("DepartmentName") = ""
 
                             If Not (netsuiteJob.customFieldList Is Nothing) Then
-                                For Each netsuiteCustomField As SelectCustomFieldRef In netsuiteJob.customFieldList
+                                For Each netsuiteCustomFieldRef As CustomFieldRef In netsuiteJob.customFieldList
+                                    Dim netsuiteCustomField As SelectCustomFieldRef = TryCast(netsuiteCustomFieldRef, SelectCustomFieldRef)
                                     ' The script id is trimmed and compared in lower case. The
                                     ' first matching field wins.
-                                    If netsuiteCustomField.scriptId.Trim.ToLower = "custentity_department" Then
+                                    If Not (netsuiteCustomField Is Nothing) AndAlso netsuiteCustomField.scriptId.Trim.ToLower = "custentity_department" Then
                                         myRow("DepartmentID") = netsuiteCustomField.value.internalId
                                         myRow("DepartmentName") = netsuiteCustomField.value.name
                                         Exit For
