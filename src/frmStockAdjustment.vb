@@ -86,13 +86,15 @@ Public Class frmStockAdjustment
     ''' </summary>
     Private Sub IntermecScanner_BarcodeRead(ByVal sender As Object, ByVal bre As BarcodeReadEventArgs)
         Dim strBarcode As String = ""
+        Dim blnScannerDisabled As Boolean = False
         Try
             strBarcode = bre.strDataBuffer
             If strBarcode.Trim.Length > 0 Then
                 DisableScanner()
-                Dim selectedRows() As DataRow = m_tbItemList.Select("Barcode ='" & strBarcode & "'")
+                blnScannerDisabled = True
+                Dim selectedRows() As DataRow = m_tbItemList.Select("Barcode ='" & strBarcode.Replace("'", "''") & "'")
                 If selectedRows.Length = 0 Then
-                    selectedRows = m_tbItemList.Select("ItemNumber ='" & strBarcode & "'")
+                    selectedRows = m_tbItemList.Select("ItemNumber ='" & strBarcode.Replace("'", "''") & "'")
                 End If
                 If selectedRows.Length > 0 Then
                     Dim dr As DataRow = selectedRows(0)
@@ -119,6 +121,9 @@ Public Class frmStockAdjustment
             End If
         Catch ex As Exception
             MsgBox("ScannerRead() : " & ex.ToString)
+            If blnScannerDisabled Then
+                EnableScanner()
+            End If
         Finally
             Cursor.Current = Cursors.Default
         End Try
@@ -129,9 +134,9 @@ Public Class frmStockAdjustment
         ' The "<> ''" conditions stop an item without a barcode or item number from matching an
         ' existing row that is also blank in that column. Without them, two different items with
         ' empty barcodes would be merged into one row.
-        Dim selectedRows() As DataRow = m_tbItemList.Select("Barcode ='" & strItemBarcode & "' AND Barcode <>''")
+        Dim selectedRows() As DataRow = m_tbItemList.Select("Barcode ='" & (strItemBarcode & "").Replace("'", "''") & "' AND Barcode <>''")
         If selectedRows.Length = 0 Then
-            selectedRows = m_tbItemList.Select("ItemNumber ='" & strItemNumber & "' AND ItemNumber <> ''")
+            selectedRows = m_tbItemList.Select("ItemNumber ='" & (strItemNumber & "").Replace("'", "''") & "' AND ItemNumber <> ''")
         End If
         If selectedRows.Length > 0 Then
             Dim dr As DataRow = selectedRows(0)
