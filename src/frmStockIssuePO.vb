@@ -50,15 +50,15 @@ Public Class frmStockIssuePO
             cboLocation.DisplayMember = "LocationName"
             cboLocation.ValueMember = "InternalID"
             m_nlnLocationIsBinding = False
-            ' The flag is False again here, so this selection runs the location handler and
-            ' filters the departments.
-            cboLocation.SelectedValue = mdlDeclaration.g_strLocationInteralID
 
             'By default, department combo box will shows all the Department
             cboDepartment.DataSource = mdlDeclaration.g_listDepartment
             cboDepartment.DisplayMember = "DepartmentName"
             cboDepartment.ValueMember = "InternalID"
             cboDepartment.SelectedIndex = 0
+            ' The flag is False again here, so this selection runs the location handler and
+            ' filters the departments.
+            cboLocation.SelectedValue = mdlDeclaration.g_strLocationInteralID
             For Each r In m_tbItemList.Rows
                 ' The sign is added as text, so Quantity 5 becomes "-5". CDbl turns it back into a
                 ' number at save, and a negative adjustment is what makes this an issue.
@@ -89,7 +89,7 @@ Public Class frmStockIssuePO
 
     Private Sub btnInputJobNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInputJobNo.Click
         Using fProject As New frmProjectList(True)
-            If (fProject.ShowDialog = Windows.Forms.DialogResult.OK AndAlso fProject.ShowDialog = Windows.Forms.DialogResult.OK) Then
+            If (fProject.ShowDialog = Windows.Forms.DialogResult.OK) Then
                 Dim tmpList As List(Of clsDepartmentEntity) = CType(cboDepartment.DataSource, List(Of clsDepartmentEntity))
                 Dim tmpDepartmentList As New List(Of clsDepartmentEntity)
                 ' The job's department must be in the department list as it is now, which the
