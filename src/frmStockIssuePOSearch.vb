@@ -121,6 +121,8 @@ Public Class frmStockIssuePOSearch
             Me.m_blnHasNonInvItem = False
             Me.lblStatus.Visible = True
             Me.lblPOStatus.Text = ""
+            Me.lblLocation.Text = ""
+            Me.lblDepartment.Text = ""
             ' Lets "Please wait..." paint before the blocking web call.
             Application.DoEvents()
             Me.m_tbPOItemList.Rows.Clear()
