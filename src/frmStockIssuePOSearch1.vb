@@ -62,6 +62,9 @@ Public Class frmStockIssuePOSearch1
 
             ' The previous PO's lines are cleared before any new lookup.
             m_tbPOItemList.Rows.Clear()
+            m_netsuitePO = Nothing
+            lblLocation.Text = ""
+            lblDepartment.Text = ""
 
 
             Dim strPONumber As String = txtPoNumber.Text.Trim
@@ -76,7 +79,7 @@ Public Class frmStockIssuePOSearch1
                 Dim f1 As SearchEnumMultiSelectField = New SearchEnumMultiSelectField
                 f1.operator = SearchEnumMultiSelectFieldOperator.anyOf
                 f1.operatorSpecified = True
-                Dim lstpartValues(1) As String
+                Dim lstpartValues(0) As String
                 lstpartValues(0) = "_purchaseOrder"
                 f1.searchValue = lstpartValues
 
