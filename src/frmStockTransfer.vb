@@ -41,12 +41,14 @@ Public Class frmStockTransfer
     End Sub
     Private Sub IntermecScanner_BarcodeRead(ByVal sender As Object, ByVal bre As Intermec.DataCollection.BarcodeReadEventArgs)
         Dim strBuff As String = ""
+        Dim blnDisabled As Boolean = False
         Try
             strBuff = bre.strDataBuffer
             If strBuff.Trim.Length > 0 Then
                 ' The handler is detached while a quantity dialog or web search runs, so a second
-                ' scan cannot re-enter. It is attached again at the end of this block.
+                ' scan cannot re-enter. It is attached again in Finally.
                 DisableScanner()
+                blnDisabled = True
 
                 ' Quotes are doubled so the scanned text stays a valid filter literal. A scan is
                 ' matched on Barcode first, then on ItemNumber.
@@ -68,11 +70,11 @@ Public Class frmStockTransfer
                 Else
                     ProceedBarcode(strBuff)
                 End If
-                EnableScanner()
             End If
         Catch ex As Exception
             MsgBox("ScannerRead() : " & ex.ToString())
         Finally
+            If blnDisabled Then EnableScanner()
             Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
         End Try
     End Sub
@@ -419,14 +421,14 @@ Public Class frmStockTransfer
             Try
                 ' The grid moves its current row to the tapped one only after MouseDown.
                 gridView.CurrentRowIndex = hti.Row
-                Dim intRowIndex As Integer = gridView.CurrentRowIndex
+                Dim intRowIndex As Integer = hti.Row
                 If intRowIndex >= 0 Then
 
                     ' Indexes 0, 3 and 4 are InternalID, ItemNumber and Description in the table
                     ' style.
-                    Dim strInternalID As String = gridView.Item(gridView.CurrentRowIndex, 0).ToString
-                    Dim strItemNumber As String = gridView.Item(gridView.CurrentRowIndex, 3).ToString
-                    Dim strDescription As String = gridView.Item(gridView.CurrentRowIndex, 4).ToString
+                    Dim strInternalID As String = gridView.Item(intRowIndex, 0).ToString
+                    Dim strItemNumber As String = gridView.Item(intRowIndex, 3).ToString
+                    Dim strDescription As String = gridView.Item(intRowIndex, 4).ToString
 
                     If MessageBox.Show("Remove Item?" & vbCrLf & vbCrLf & strItemNumber & " - " & strDescription, "Remove Item", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
                         Dim dt As DataTable = gridView.DataSource
