@@ -204,7 +204,7 @@ Public Class frmTest
             Dim _row As DataRow
             Dim _csResp As New com.netsuite.webservices.CustomRecordSearch
             Dim _csBasicResp As New com.netsuite.webservices.CustomRecordSearchBasic
-            Dim _tgSearch As New com.netsuite.webservices.TransactionSearch
+            Dim _tgSearch As New com.netsuite.webservices.ItemSearch
             Dim _msefTransactionType As New com.netsuite.webservices.SearchEnumMultiSelectField
             _msefTransactionType.operator = com.netsuite.webservices.SearchEnumMultiSelectFieldOperator.anyOf
             _msefTransactionType.operatorSpecified = True
@@ -226,9 +226,14 @@ Public Class frmTest
             _ssfTranLineUnit.operator = com.netsuite.webservices.SearchStringFieldOperator.is
             _ssfTranLineUnit.operatorSpecified = True
             _ssfTranLineUnit.searchValue = _strItemCode
+            Dim _ssfBarcode As New com.netsuite.webservices.SearchStringField()
+            _ssfBarcode.operator = com.netsuite.webservices.SearchStringFieldOperator.is
+            _ssfBarcode.operatorSpecified = True
+            _ssfBarcode.searchValue = _strBarcode
             '---
-            Dim _tgSearchAdv As New com.netsuite.webservices.TransactionSearchBasic
-            _tgSearchAdv.item = _msefDefaultLocation
+            Dim _tgSearchAdv As New com.netsuite.webservices.ItemSearchBasic
+            If _strItemCode.Length > 0 Then _tgSearchAdv.itemId = _ssfTranLineUnit
+            If _strBarcode.Length > 0 Then _tgSearchAdv.mpn = _ssfBarcode
             _tgSearch.basic = _tgSearchAdv
             '---
             Dim _srResp As com.netsuite.webservices.SearchResult
