@@ -117,6 +117,7 @@ Module mdlSQLCE
 
             'pass in the sql string to the SQLCEReturnDataSet subroutine to execute
             em = SQLCEReturnDataSet(strSQL)
+            If em Is Nothing Then Exit Function
 
             Select Case em.Tables(0).Rows.Count()
                 Case 1 ' table is found in database
@@ -160,15 +161,19 @@ Module mdlSQLCE
                 If SQLCECheckTableExists(strTable, g_strConnectionString) = True Then
 
                     Dim conn As New SqlCeConnection(g_strConnectionString)
-                    conn.Open()
-                    Dim sql As String = "DROP TABLE " & strTable
-                    Dim cmdName As String = sql
-                    Dim cmd As New SqlCeCommand(cmdName, conn)
-                    cmd.CommandType = CommandType.Text
-                    cmd.ExecuteNonQuery()
-                    cmd.Dispose()
-                    conn.Close()
-                    conn.Dispose()
+                    Dim cmd As SqlCeCommand = Nothing
+                    Try
+                        conn.Open()
+                        Dim sql As String = "DROP TABLE " & strTable
+                        Dim cmdName As String = sql
+                        cmd = New SqlCeCommand(cmdName, conn)
+                        cmd.CommandType = CommandType.Text
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        If cmd IsNot Nothing Then cmd.Dispose()
+                        conn.Close()
+                        conn.Dispose()
+                    End Try
                 End If
             End If
         Catch ex As SqlCeException
@@ -190,17 +195,20 @@ Module mdlSQLCE
             If File.Exists(g_strDatabaseFile) Then
                 ' create new instance of connection object and open
                 Dim conn As New SqlCeConnection(g_strConnectionString)
-                conn.Open()
+                Dim cmd As SqlCeCommand = Nothing
+                Try
+                    conn.Open()
 
-                ' create new instance of the command object
-                Dim cmd As New SqlCeCommand(strSQL, conn)
-                cmd.CommandType = CommandType.Text
+                    ' create new instance of the command object
+                    cmd = New SqlCeCommand(strSQL, conn)
+                    cmd.CommandType = CommandType.Text
 
-                returnValue = cmd.ExecuteNonQuery()
-
-                cmd.Dispose()
-                conn.Close()
-                conn.Dispose()
+                    returnValue = cmd.ExecuteNonQuery()
+                Finally
+                    If cmd IsNot Nothing Then cmd.Dispose()
+                    conn.Close()
+                    conn.Dispose()
+                End Try
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -223,19 +231,22 @@ Module mdlSQLCE
 
             ' create a new instance of a connection object
             Dim conn As New SqlCeConnection(g_strConnectionString)
+            Dim dataAdapter As SqlCeDataAdapter = Nothing
+            Try
+                'open the connection
+                conn.Open()
 
-            'open the connection
-            conn.Open()
+                ' create a new instance of a data adapter
+                dataAdapter = New SqlCeDataAdapter(strSQL, conn)
 
-            ' create a new instance of a data adapter
-            Dim dataAdapter As New SqlCeDataAdapter(strSQL, conn)
+                'execute the query and fill the datatable
+                dataAdapter.Fill(dtData)
+            Finally
+                If dataAdapter IsNot Nothing Then dataAdapter.Dispose()
+                conn.Close()
 
-            'execute the query and fill the datatable
-            dataAdapter.Fill(dtData)
-
-            conn.Close()
-
-            conn.Dispose()
+                conn.Dispose()
+            End Try
 
             returnValue = dtData
 
@@ -262,19 +273,20 @@ Module mdlSQLCE
 
             ' create a new instance of a connection object
             Dim conn As New SqlCeConnection(g_strConnectionString)
+            Try
+                'open the connection
+                conn.Open()
 
-            'open the connection
-            conn.Open()
+                ' create a new instance of a data adapter
+                Dim dataAdapter As New SqlCeDataAdapter(strSQL, conn)
 
-            ' create a new instance of a data adapter
-            Dim dataAdapter As New SqlCeDataAdapter(strSQL, conn)
+                'execute the query and fill the dataset
+                dataAdapter.Fill(dsData2)
+            Finally
+                conn.Close()
 
-            'execute the query and fill the dataset
-            dataAdapter.Fill(dsData2)
-
-            conn.Close()
-
-            conn.Dispose()
+                conn.Dispose()
+            End Try
 
             returnValue = dsData2
 
@@ -343,7 +355,11 @@ Module mdlSQLCE
                 SQLCEExecuteReader = rdr.Item(0) 'get first column value or by column name rdr.Item("id")
             End While
         Catch ex As Exception
-            ShowErrors(CType(ex, SqlCeException))
+            If TypeOf ex Is SqlCeException Then
+                ShowErrors(CType(ex, SqlCeException))
+            Else
+                MessageBox.Show(ex.Message)
+            End If
         Finally
             ' Each object is released only if it was created, so a failure in Open or
             ' ExecuteReader still cleans up whatever exists.
