@@ -88,7 +88,7 @@ Public Class clsNetSuite
                 End If
             Next
             If result.pageIndex < result.totalPages Then
-                result = g_netSuiteService.searchMoreWithId(result.searchId, i + 1)
+                result = SearchMoreRecord(result.searchId, i + 1)
             End If
         Next
 
@@ -132,7 +132,7 @@ Public Class clsNetSuite
                 End If
             Next
             If result.pageIndex < result.totalPages Then
-                result = g_netSuiteService.searchMoreWithId(result.searchId, i + 1)
+                result = SearchMoreRecord(result.searchId, i + 1)
             End If
         Next
 
@@ -180,7 +180,7 @@ Public Class clsNetSuite
                 End If
             Next
             If result.pageIndex < result.totalPages Then
-                result = g_netSuiteService.searchMoreWithId(result.searchId, i + 1)
+                result = SearchMoreRecord(result.searchId, i + 1)
             End If
         Next
 

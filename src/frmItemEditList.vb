@@ -286,7 +286,7 @@ Public Class frmItemEditList
                             End If
                         Next
                         If (SearchRecord.pageIndex < SearchRecord.totalPages) Then
-                            SearchRecord = g_netSuiteService.searchMoreWithId(SearchRecord.searchId, iPage + 1)
+                            SearchRecord = clsNetSuite.SearchMoreRecord(SearchRecord.searchId, iPage + 1)
                         End If
                     Next
                 End If

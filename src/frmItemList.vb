@@ -423,7 +423,7 @@ LoopPoint:
                     Next
 
                     If result.pageIndex < result.totalPages Then
-                        result = g_netSuiteService.searchMoreWithId(result.searchId, _
+                        result = clsNetSuite.SearchMoreRecord(result.searchId, _
                                                                   nSearchPage + 1)
                     End If
 

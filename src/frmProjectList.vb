@@ -247,7 +247,7 @@ Public Class frmProjectList
                     ' The guard stops a fetch past the last page. The last pass therefore only
                     ' reads rows.
                     If srJob.pageIndex < srJob.totalPages Then
-                        srJob = g_netSuiteService.searchMoreWithId(srJob.searchId, i + 1)
+                        srJob = clsNetSuite.SearchMoreRecord(srJob.searchId, i + 1)
                     End If
                 Next
             End If

@@ -276,7 +276,7 @@ Public Class frmStockAdjustment
                     ' Pages are numbered from 1, so i + 1 requests the page after the one just
                     ' read.
                     If (searchResult.pageIndex < searchResult.totalPages) Then
-                        searchResult = g_netSuiteService.searchMoreWithId(searchResult.searchId, i + 1)
+                        searchResult = clsNetSuite.SearchMoreRecord(searchResult.searchId, i + 1)
                     End If
                 Next
 

@@ -211,7 +211,7 @@ Public Class frmStockTransfer
                         End If
                     Next
                     If sr.pageIndex < sr.totalPages Then
-                        sr = g_netSuiteService.searchMoreWithId(sr.searchId, searchPage + 1)
+                        sr = clsNetSuite.SearchMoreRecord(sr.searchId, searchPage + 1)
                     End If
                 Next
 

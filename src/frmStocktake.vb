@@ -281,7 +281,7 @@ Public Class frmStocktake
                     'do while the page 
                     If result.pageIndex < result.totalPages Then
                         'Go to next page 
-                        result = mdlDeclaration.g_netSuiteService.searchMoreWithId(result.searchId, index + 1)
+                        result = clsNetSuite.SearchMoreRecord(result.searchId, index + 1)
                     End If
                 Next
 

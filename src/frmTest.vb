@@ -270,7 +270,7 @@ Public Class frmTest
                         End If
                     Next _intRecord
                     If _srResp.pageIndex < _srResp.totalPages Then
-                        _srResp = CType(g_netSuiteService.searchMoreWithId(_srResp.searchId, _intPage + 1), com.netsuite.webservices.SearchResult)
+                        _srResp = CType(clsNetSuite.SearchMoreRecord(_srResp.searchId, _intPage + 1), com.netsuite.webservices.SearchResult)
                     End If
 
                 Next _intPage
