@@ -186,6 +186,8 @@ Public Class frmCustomerList
                         End If
                     Next
                 End If
+            Else
+                MessageBox.Show("The customer search was not successful.", "Error")
             End If
 
             dgItem.DataSource = m_tbSource

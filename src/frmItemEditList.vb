@@ -236,6 +236,7 @@ Public Class frmItemEditList
                 Do
                     SearchRecord = clsNetSuite.SearchRecord(Search)
                     If SearchRecord.status.isSuccess = False Then
+                        MessageBox.Show("The item search was not successful.", "Error")
                         Exit Do
                     Else
                         'If SearchRecord is nothing by StrItemNumber, try to search by strBarcode

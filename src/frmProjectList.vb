@@ -250,6 +250,8 @@ Public Class frmProjectList
                         srJob = clsNetSuite.SearchMoreRecord(srJob.searchId, i + 1)
                     End If
                 Next
+            ElseIf Not srJob.status.isSuccess Then
+                MessageBox.Show("The job search was not successful.", "Error")
             End If
 
             dgItem.DataSource = m_tbSource
