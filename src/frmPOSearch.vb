@@ -58,6 +58,8 @@ Public Class frmPOSearch
     Try
       lblStatus.Visible = True
       lblPOStatus.Text = ""
+      lblLocation.Text = ""
+      lblDepartment.Text = ""
       ' Lets the "Please wait..." label paint before the blocking web service call.
       Application.DoEvents()
 
@@ -78,7 +80,7 @@ Public Class frmPOSearch
       Dim typeSearch As New SearchEnumMultiSelectField()
       typeSearch.operator = SearchEnumMultiSelectFieldOperator.anyOf
       typeSearch.operatorSpecified = True
-      Dim strTypes(1) As String
+      Dim strTypes(0) As String
       strTypes(0) = "_purchaseOrder"
       typeSearch.searchValue = strTypes
 
