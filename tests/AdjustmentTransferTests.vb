@@ -273,6 +273,24 @@ Public Class AdjustmentTransferTests
     End Sub
 
     <Fact>
+    Public Sub ACodeWithAQuoteIsLookedUpAndScanningGoesOn()
+        Ui.Run(Sub()
+                   Program.LogIn(TestData.Location)
+                   Using d As New Dialogs
+                       d.On(Of frmInputValue)(Sub(f) Answer(f, "2"))
+                       WithForm(New frmStockAdjustment(False),
+                                Sub(f)
+                                    Scan("O'NEIL-10")
+                                    Scan("9310001000028")
+                                    Dim tb As DataTable = f.gridView.DataSource
+                                    Assert.Equal("-2", tb.Rows.Cast(Of DataRow).Single()("AdjustQtyBy"))
+                                End Sub)
+                       Assert.Equal({"Item not found!"}, d.Messages)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ATappedColumnHeaderLeavesTheLinesInTheOrderTheyWereScanned()
         Ui.Run(Sub()
                    Program.LogIn(TestData.Location)

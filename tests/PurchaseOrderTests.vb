@@ -27,6 +27,8 @@ Public Class PurchaseOrderTests
                                                  PickNext(d, "3")
                                                  Tap(f.gridView, 1, 0)
                                                  f.txtDeliveryNumber.Text = "DN-5001"
+                                                 ' Save tapped twice: the second tap arrives while the first saves.
+                                                 f.BeginInvoke(New Action(AddressOf f.btnSave.PerformClick))
                                                  f.btnSave.PerformClick()
                                              End Sub)
                        m.Show()
@@ -45,8 +47,13 @@ Public Class PurchaseOrderTests
                    Program.LogIn(TestData.Location)
                    Using d As New Dialogs, f As New frmPOSearch
                        f.Show()
+                       f.txtPoNumber.Text = "PO1001"
+                       f.btnSearch.PerformClick()
+                       f.txtPoNumber.Text = ""
                        f.btnSearch.PerformClick()
                        Assert.Equal("Please enter PO Number.", d.LastMessage)
+                       Assert.False(f.btnReceive.Enabled)
+                       Assert.Equal("", f.lblLocation.Text)
                        f.txtPoNumber.Text = "PO9999"
                        f.btnSearch.PerformClick()
                        Assert.Equal("PO Number Not found!", f.lblPOStatus.Text)
@@ -73,6 +80,27 @@ Public Class PurchaseOrderTests
                    Dim tbPO As DataTable = SearchPO("PO1002")
                    Assert.Equal({"10", "6", "50"}, Column(tbPO, "Received"))
                    Assert.Equal({"0", "0", "0"}, Column(tbPO, "Remaining"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnItemOnTwoPOLinesIsReceivedOnTheLineItWasPickedOn()
+        Ui.Run(Sub()
+                   Program.LogIn(TestData.Location)
+                   Using d As New Dialogs, f As New frmPOSearch
+                       f.Show()
+                       f.txtPoNumber.Text = "PO1006"
+                       f.btnSearch.PerformClick()
+                       d.On(Of frmPOReceive)(Sub(r)
+                                                 PickNext(d, "3")
+                                                 Tap(r.gridView, 1, 0)
+                                                 r.txtDeliveryNumber.Text = "DN-5006"
+                                                 r.btnSave.PerformClick()
+                                             End Sub)
+                       f.btnReceive.PerformClick()
+                       Assert.StartsWith("Save successfully!", d.LastMessage)
+                   End Using
+                   Assert.Equal({"0", "3"}, Column(SearchPO("PO1006"), "Received"))
                End Sub)
     End Sub
 
