@@ -113,11 +113,11 @@ Public Class frmCustomerList
             ' The table is cleared before validation, so an empty query also empties a grid that
             ' is already bound. Exit Sub still runs the Finally block, which hides the label.
             m_tbSource.Rows.Clear()
-            Dim strSONo As String
+            Dim strCustomerNo As String
             Dim strCustomerName As String
-            strSONo = txtCustNo.Text.Trim
+            strCustomerNo = txtCustNo.Text.Trim
             strCustomerName = txtCustName.Text.Trim
-            If strSONo.Length = 0 And strCustomerName.Length = 0 Then
+            If strCustomerNo.Length = 0 And strCustomerName.Length = 0 Then
                 MessageBox.Show("Please enter at least Customer No or Name.", "Warning")
                 Exit Sub
             End If
@@ -129,36 +129,33 @@ Public Class frmCustomerList
             companyNameSearchField.operatorSpecified = True
             companyNameSearchField.searchValue = strCustomerName
 
-            Dim parentSearchField As New com.netsuite.webservices.SearchStringField
-            parentSearchField.operator = com.netsuite.webservices.SearchStringFieldOperator.hasKeywords
-            parentSearchField.operatorSpecified = True
-            parentSearchField.searchValue = strSONo
+            Dim customerNoSearchField As New com.netsuite.webservices.SearchStringField
+            customerNoSearchField.operator = com.netsuite.webservices.SearchStringFieldOperator.hasKeywords
+            customerNoSearchField.operatorSpecified = True
+            customerNoSearchField.searchValue = strCustomerNo
 
             ' isInactive = False limits results to active customers.
             Dim notInactiveSearchField As New com.netsuite.webservices.SearchBooleanField
             notInactiveSearchField.searchValueSpecified = True
             notInactiveSearchField.searchValue = False
 
-            Dim ItemSearchField As New com.netsuite.webservices.CustomerSearchBasic
-            ItemSearchField.isInactive = notInactiveSearchField
+            Dim customerSearchBasic As New com.netsuite.webservices.CustomerSearchBasic
+            customerSearchBasic.isInactive = notInactiveSearchField
 
             ' Each criterion is attached only when its box is non-empty; when both are filled,
             ' both must match.
             If strCustomerName.Length > 0 Then
-                ItemSearchField.companyName = companyNameSearchField
+                customerSearchBasic.companyName = companyNameSearchField
             End If
 
-            If strSONo.Length > 0 Then
-                ItemSearchField.entityId = parentSearchField
+            If strCustomerNo.Length > 0 Then
+                customerSearchBasic.entityId = customerNoSearchField
             End If
 
-            Dim SalesOrderSearchField As New com.netsuite.webservices.SearchBooleanField
-            SalesOrderSearchField.searchValue = False
-
-            search.basic = ItemSearchField
+            search.basic = customerSearchBasic
 
 
-            Dim searchResult As com.netsuite.webservices.SearchResult = clsNetSuite.SearchRecord(ItemSearchField)
+            Dim searchResult As com.netsuite.webservices.SearchResult = clsNetSuite.SearchRecord(customerSearchBasic)
 
             If searchResult.status.isSuccess Then
                 If searchResult.totalRecords > 0 Then
