@@ -21,7 +21,7 @@ Public Class frmStockAdjustment
     ''' cboLocation_SelectedIndexChanged ignores the change events that binding raises. Department
     ''' filtering then runs once, from the SelectedValue assignment that follows.
     ''' </summary>
-    Private m_nlnLocationIsBinding As Boolean = False
+    Private m_blnLocationIsBinding As Boolean = False
     Private m_strDepartmentIDRelateToJob As String = ""
     Private m_strPONo As String = ""
 
@@ -337,11 +337,11 @@ Public Class frmStockAdjustment
             AddHandler colEdit.TextBox.VisibleChanged, Sub(box As Object, args As EventArgs) CType(box, Control).Visible = False
             AddHandler colRemove.TextBox.VisibleChanged, Sub(box As Object, args As EventArgs) CType(box, Control).Visible = False
 
-            m_nlnLocationIsBinding = True
+            m_blnLocationIsBinding = True
             cboLocation.DataSource = g_listLocation
             cboLocation.DisplayMember = "LocationName"
             cboLocation.ValueMember = "InternalID"
-            m_nlnLocationIsBinding = False
+            m_blnLocationIsBinding = False
             ' This assignment raises SelectedIndexChanged, which fills the department list for the
             ' location.
             cboLocation.SelectedValue = g_strLocationInteralID
@@ -711,26 +711,26 @@ Public Class frmStockAdjustment
     ''' filtered list: 1 for Red and Commercial, 3 for Residential, 0 for Perth.
     ''' </summary>
     Private Sub cboLocation_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboLocation.SelectedIndexChanged
-        If m_nlnLocationIsBinding Then Exit Sub
+        If m_blnLocationIsBinding Then Exit Sub
 
-        Dim nlnDefaultIndexDepartment As Integer = 0
+        Dim intDefaultIndexDepartment As Integer = 0
         Dim listDept As New List(Of clsDepartmentEntity)
         Select Case cboLocation.Text
             Case "TORBENO Red"
                 listDept = g_listDepartment.FindAll(Function(col As clsDepartmentEntity) col.DepartmentName.StartsWith("X") Or col.InternalID = "-1")
                 cboDepartment.Enabled = True
-                nlnDefaultIndexDepartment = 1
+                intDefaultIndexDepartment = 1
             Case "Commercial"
                 listDept = g_listDepartment.FindAll(Function(col As clsDepartmentEntity) col.DepartmentName.StartsWith("C") Or col.InternalID = "-1")
                 cboDepartment.Enabled = True
-                nlnDefaultIndexDepartment = 1
+                intDefaultIndexDepartment = 1
             Case "Perth"
                 listDept = g_listDepartment.FindAll(Function(col As clsDepartmentEntity) Not col.DepartmentName.StartsWith("A") Or col.InternalID = "-1")
                 cboDepartment.Enabled = True
             Case "Residential"
                 listDept = g_listDepartment.FindAll(Function(col As clsDepartmentEntity) col.DepartmentName.StartsWith("R") Or col.InternalID = "-1")
                 cboDepartment.Enabled = True
-                nlnDefaultIndexDepartment = 3
+                intDefaultIndexDepartment = 3
             ' Any other location leaves only the "-1" entry at index 0, which Save rejects.
             Case Else
                 listDept = g_listDepartment.FindAll(Function(col As clsDepartmentEntity) col.InternalID = "-1")
@@ -739,7 +739,7 @@ Public Class frmStockAdjustment
         cboDepartment.DataSource = listDept
         cboDepartment.DisplayMember = "DepartmentName"
         cboDepartment.ValueMember = "InternalID"
-        cboDepartment.SelectedIndex = nlnDefaultIndexDepartment
+        cboDepartment.SelectedIndex = intDefaultIndexDepartment
     End Sub
 
 

@@ -13,7 +13,7 @@ Public Class frmStockIssuePO
     Dim m_strCustomerInternalID As String = ""
     Dim m_strJobInternalID As String = ""
     Dim m_blnExpanded As Boolean = False
-    Dim m_nlnLocationIsBinding As Boolean = False
+    Dim m_blnLocationIsBinding As Boolean = False
     Dim m_strDepartmentIDRelateToJob As String = ""
     Dim m_strPONumber As String = ""
 
@@ -45,11 +45,11 @@ Public Class frmStockIssuePO
             Dim r As DataRow
 
             'Location combo box binding here
-            m_nlnLocationIsBinding = True
+            m_blnLocationIsBinding = True
             cboLocation.DataSource = mdlDeclaration.g_listLocation
             cboLocation.DisplayMember = "LocationName"
             cboLocation.ValueMember = "InternalID"
-            m_nlnLocationIsBinding = False
+            m_blnLocationIsBinding = False
 
             'By default, department combo box will shows all the Department
             cboDepartment.DataSource = mdlDeclaration.g_listDepartment
@@ -266,7 +266,7 @@ Public Class frmStockIssuePO
 
     Private Sub cboLocation_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboLocation.SelectedIndexChanged
         'Modify Items
-        If m_nlnLocationIsBinding = False Then
+        If m_blnLocationIsBinding = False Then
             Dim lngIndex As Integer = 0
             Dim lstDepartment As New Generic.List(Of clsDepartmentEntity) 'Need list for department combo box
             ' Matching is done on the displayed location name. lngIndex is the default department

@@ -9,7 +9,7 @@ Public Class frmStocktake
     Private m_blnExpanded As Boolean = False
 
     Private m_strMemo As String = ""
-    Private m_nlnLocationIsBinding As Boolean = False
+    Private m_blnLocationIsBinding As Boolean = False
 
     Private m_strDepartmentIDRelateToJob As String = ""
 
@@ -367,13 +367,13 @@ Public Class frmStocktake
 
             ' Assigning DataSource raises SelectedIndexChanged. The flag makes the handler ignore
             ' it until ValueMember is set.
-            m_nlnLocationIsBinding = True
+            m_blnLocationIsBinding = True
 
             cboLocation.DataSource = mdlDeclaration.g_listLocation
             cboLocation.DisplayMember = "LocationName"
             cboLocation.ValueMember = "InternalID"
 
-            m_nlnLocationIsBinding = False
+            m_blnLocationIsBinding = False
 
             ' This runs with the flag cleared, so the department list is built for the saved
             ' location.
@@ -533,7 +533,7 @@ Public Class frmStocktake
     'Event changing the Location ComboBox
     Private Sub cboLocation_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboLocation.SelectedIndexChanged
 
-        If Not m_nlnLocationIsBinding Then
+        If Not m_blnLocationIsBinding Then
             Dim defaultIndex As Integer = 0
             Dim tbDepartment As New List(Of clsDepartmentEntity)
 
