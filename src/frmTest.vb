@@ -202,42 +202,23 @@ Public Class frmTest
 
             'Search
             Dim _row As DataRow
-            Dim _csResp As New com.netsuite.webservices.CustomRecordSearch
-            Dim _csBasicResp As New com.netsuite.webservices.CustomRecordSearchBasic
-            Dim _tgSearch As New com.netsuite.webservices.ItemSearch
-            Dim _msefTransactionType As New com.netsuite.webservices.SearchEnumMultiSelectField
-            _msefTransactionType.operator = com.netsuite.webservices.SearchEnumMultiSelectFieldOperator.anyOf
-            _msefTransactionType.operatorSpecified = True
-            Dim _strTransactionType(1) As String
-            _strTransactionType(0) = "Inventory Adjustment"
-            _msefTransactionType.searchValue = _strTransactionType
-            '---
-            Dim _msefDefaultLocation As New com.netsuite.webservices.SearchMultiSelectField() 'Field of record transactionline
-            _msefDefaultLocation.operator = com.netsuite.webservices.SearchMultiSelectFieldOperator.anyOf
-            _msefDefaultLocation.operatorSpecified = True
-            Dim _lstRecordRefDefaultLocation As New List(Of com.netsuite.webservices.RecordRef)
-            Dim _RecordRefDefaultLocation As New com.netsuite.webservices.RecordRef()
-            _RecordRefDefaultLocation.internalId = 5684
-            _RecordRefDefaultLocation.type = com.netsuite.webservices.RecordType.inventoryItem
-            _lstRecordRefDefaultLocation.Add(_RecordRefDefaultLocation)
-            _msefDefaultLocation.searchValue = _lstRecordRefDefaultLocation.ToArray
-            '---
-            Dim _ssfTranLineUnit As New com.netsuite.webservices.SearchStringField()
-            _ssfTranLineUnit.operator = com.netsuite.webservices.SearchStringFieldOperator.is
-            _ssfTranLineUnit.operatorSpecified = True
-            _ssfTranLineUnit.searchValue = _strItemCode
+            Dim _itemSearch As New com.netsuite.webservices.ItemSearch
+            Dim _ssfItemCode As New com.netsuite.webservices.SearchStringField()
+            _ssfItemCode.operator = com.netsuite.webservices.SearchStringFieldOperator.is
+            _ssfItemCode.operatorSpecified = True
+            _ssfItemCode.searchValue = _strItemCode
             Dim _ssfBarcode As New com.netsuite.webservices.SearchStringField()
             _ssfBarcode.operator = com.netsuite.webservices.SearchStringFieldOperator.is
             _ssfBarcode.operatorSpecified = True
             _ssfBarcode.searchValue = _strBarcode
             '---
-            Dim _tgSearchAdv As New com.netsuite.webservices.ItemSearchBasic
-            If _strItemCode.Length > 0 Then _tgSearchAdv.itemId = _ssfTranLineUnit
-            If _strBarcode.Length > 0 Then _tgSearchAdv.mpn = _ssfBarcode
-            _tgSearch.basic = _tgSearchAdv
+            Dim _itemSearchBasic As New com.netsuite.webservices.ItemSearchBasic
+            If _strItemCode.Length > 0 Then _itemSearchBasic.itemId = _ssfItemCode
+            If _strBarcode.Length > 0 Then _itemSearchBasic.mpn = _ssfBarcode
+            _itemSearch.basic = _itemSearchBasic
             '---
             Dim _srResp As com.netsuite.webservices.SearchResult
-            _srResp = g_netSuiteService.search(_tgSearch)
+            _srResp = g_netSuiteService.search(_itemSearch)
 
             ' On failure or zero matches, the grid is bound to the empty table and the count shows
             ' 0.
@@ -270,7 +251,7 @@ Public Class frmTest
                         End If
                     Next _intRecord
                     If _srResp.pageIndex < _srResp.totalPages Then
-                        _srResp = CType(clsNetSuite.SearchMoreRecord(_srResp.searchId, _intPage + 1), com.netsuite.webservices.SearchResult)
+                        _srResp = clsNetSuite.SearchMoreRecord(_srResp.searchId, _intPage + 1)
                     End If
 
                 Next _intPage
