@@ -50,7 +50,7 @@ Public Class clsSettings
             Dim strAssemblyPath As String = ""
             Dim strFullPath As String = ""
             strAssemblyPath = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetModules()(0).FullyQualifiedName)
-            strFullPath = strAssemblyPath & "\" & "AppSettings.xml"
+            strFullPath = strAssemblyPath & "\" & g_AppSettingFileName
             Return strFullPath
         End Get
     End Property 'SettingsFile
