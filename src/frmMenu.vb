@@ -55,8 +55,8 @@ Public Class frmMenu
 
     Private Sub btnTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Using frmStockAdjust As New frmTest(False)
-            frmStockAdjust.ShowDialog()
+        Using frmTest As New frmTest(False)
+            frmTest.ShowDialog()
         End Using
 
     End Sub
@@ -71,8 +71,8 @@ Public Class frmMenu
 
     Private Sub btnStockTransfer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStockTransfer.Click
 
-        Using frmStockTranafer As New frmStockTransfer
-            frmStockTranafer.ShowDialog()
+        Using frmStockTransfer As New frmStockTransfer
+            frmStockTransfer.ShowDialog()
         End Using
 
     End Sub
