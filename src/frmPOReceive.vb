@@ -39,7 +39,7 @@ Public Class frmPOReceive
 
             If strBarcode.Trim.Length > 0 Then
                 ' Detached while the dialog is open so scans in between do not re-enter this
-                ' handler; EnableScanner below reattaches it.
+                ' handler; Finally reattaches it.
                 DisableScanner()
                 blnScannerOff = True
 
@@ -62,16 +62,11 @@ Public Class frmPOReceive
                 Else
                     MessageBox.Show("Item does not belong to this PO")
                 End If
-
-                EnableScanner()
-                blnScannerOff = False
             End If
         Catch ex As Exception
             MsgBox("ScannerRead() : " & ex.ToString)
         Finally
-            If blnScannerOff Then
-                EnableScanner()
-            End If
+            If blnScannerOff Then EnableScanner()
             Cursor.Current = Cursors.Default
         End Try
     End Sub

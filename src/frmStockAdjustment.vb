@@ -113,18 +113,14 @@ Public Class frmStockAdjustment
                             dr("AdjustQtyBy") = strInputValue
                         End If
                     End Using
-                    EnableScanner()
                     Exit Sub
                 End If
                 ProceedBarcode(strBarcode)
-                EnableScanner()
             End If
         Catch ex As Exception
             MsgBox("ScannerRead() : " & ex.ToString)
-            If blnScannerDisabled Then
-                EnableScanner()
-            End If
         Finally
+            If blnScannerDisabled Then EnableScanner()
             Cursor.Current = Cursors.Default
         End Try
     End Sub
