@@ -35,6 +35,7 @@ Public Class clsSettings
     Public NetSuiteAdjInventotyStockInAccID As String = "473"
     Public StockTakeItemLineLimited As Integer = 10
     Public NetsuiteTranRetryLimited As Integer = 5
+    Public AdminPassword As String = "92270088"
     Public SoftwareUpdateURL As String = "http://updates.example/cosu/Mobile/Valtatia.Torbeno.Setup.CAB"
     ''' <summary>
     ''' This literal reads the same under day-first and month-first cultures, so Date.Parse gives

@@ -6,7 +6,7 @@ Public Class frmAdminPass
 
     Private Sub btnOk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOk.Click
         ' Surrounding spaces are ignored, so " 1234 " is compared the same as "1234".
-        If Me.txtPassword.Text.Trim = "92270088" Then
+        If Me.txtPassword.Text.Trim = g_AdminPassword Then
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Else
             MessageBox.Show("Wrong password.")

@@ -61,6 +61,9 @@ Module mdlDeclaration
 
     'Constants
     Public Const g_AppSettingFileName As String = "AppSettings.xml"
-    Public Const g_AdminPassword As String = "<ADMIN_PASSWORD>"
+    ''' <summary>
+    ''' Default only; LoadConfiguration overwrites it from the AdminPassword setting.
+    ''' </summary>
+    Public g_AdminPassword As String = "<ADMIN_PASSWORD>"
 
 End Module

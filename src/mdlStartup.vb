@@ -47,6 +47,7 @@ Module mdlStartup
         g_intNetsuiteTranRetryLimited = g_AppSettings.NetsuiteTranRetryLimited
 
         g_dtSoftwareUpdateDate = g_AppSettings.SoftwareUpdateDate
+        g_AdminPassword = g_AppSettings.AdminPassword
 
     End Sub
 

@@ -82,6 +82,7 @@ Public Class StartupLoginTests
     <Fact>
     Public Sub AdminPasswordIsChecked()
         Ui.Run(Sub()
+                   Program.LoadConfiguration()
                    Using d As New Dialogs, f As New frmAdminPass
                        f.Show()
                        f.txtPassword.Text = "1234"
@@ -92,6 +93,23 @@ Public Class StartupLoginTests
                        f.btnOk.PerformClick()
                        Assert.Equal(DialogResult.OK, f.DialogResult)
                    End Using
+                   ' The password is the AdminPassword setting, so it can be changed without a rebuild.
+                   g_AppSettings.AdminPassword = "5150"
+                   Program.LoadConfiguration()
+                   Try
+                       Using d As New Dialogs, f As New frmAdminPass
+                           f.Show()
+                           f.txtPassword.Text = "92270088"
+                           f.btnOk.PerformClick()
+                           Assert.Equal("Wrong password.", d.LastMessage)
+                           f.txtPassword.Text = "5150"
+                           f.btnOk.PerformClick()
+                           Assert.Equal(DialogResult.OK, f.DialogResult)
+                       End Using
+                   Finally
+                       g_AppSettings.AdminPassword = "92270088"
+                       Program.LoadConfiguration()
+                   End Try
                End Sub)
     End Sub
 
