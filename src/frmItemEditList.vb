@@ -128,14 +128,12 @@ Public Class frmItemEditList
     ''' <summary>
     ''' Get or set the Item's manufacturer
     ''' </summary>
-    Public Property ItemManufacturer() As Integer
+    Public Property ItemManufacturer() As String
         Get
-            ' The manufacturer is kept as text. This getter only succeeds when that text is
-            ' numeric.
-            Return CInt(m_strItemManufacturer)
+            Return m_strItemManufacturer
         End Get
-        Set(ByVal Value As Integer)
-            m_strItemManufacturer = CStr(Value)
+        Set(ByVal Value As String)
+            m_strItemManufacturer = Value
         End Set
     End Property
 #End Region

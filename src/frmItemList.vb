@@ -131,11 +131,11 @@ Public Class frmItemList
             m_intQtyOnOrder = Value
         End Set
     End Property
-    Public Property ItemManufacturer() As Integer
+    Public Property ItemManufacturer() As String
         Get
             ItemManufacturer = m_strItemManufacturer
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             m_strItemManufacturer = Value
         End Set
     End Property
