@@ -297,7 +297,8 @@ Module mdlSQLCE
     End Function
 
     ''' <summary>
-    ''' Returns Nothing after showing the error when opening or executing fails.
+    ''' Returns Nothing after showing the error when opening or executing fails. The connection
+    ''' stays open, as the result set reads and updates through it.
     ''' </summary>
     Public Function SQLCEReturnResultSet(ByVal strSql As String) As SqlCeResultSet
         ' Open connection to database
@@ -308,8 +309,6 @@ Module mdlSQLCE
             Dim cmd As SqlCeCommand = conn.CreateCommand()
             cmd.CommandText = strSql
             rs = cmd.ExecuteResultSet(ResultSetOptions.Scrollable Or ResultSetOptions.Updatable)
-            conn.Close()
-            conn.Dispose()
             Return rs  'set function return value
         Catch ex As Exception
             MessageBox.Show(ex.Message)
